@@ -1,0 +1,347 @@
+Public Class FrmPrintPreview
+#Region "Variables"
+    Private Const SRCCOPY As Int32 = 13369376
+    Private m_PrintBitmap As System.Drawing.Bitmap
+
+    Private WithEvents m_PrintDocument As Printing.PrintDocument
+    Private Declare Auto Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
+    Dim mConfigObj As NewSpkrConfig
+    Dim mCalcSubWoofers As Boolean = False
+    Dim mCalcSubWoofersSuper As Boolean = False
+#End Region
+#Region "Properties"
+    ''' <summary>
+    ''' This flag is read only inside PrintPage, so it must be set before the page is rendered to
+    ''' take effect.
+    ''' </summary>
+    Public WriteOnly Property CalcSubWoofers()
+        Set(ByVal value)
+            mCalcSubWoofers = value
+        End Set
+    End Property
+    Public WriteOnly Property CalcSubWoofersSuper()
+        Set(ByVal value)
+            mCalcSubWoofersSuper = value
+        End Set
+    End Property
+    ''' <summary>
+    ''' Replacing m_PrintDocument moves the PrintPage handler onto the new instance because the
+    ''' field is declared WithEvents. This must be set before the preview renders, since PrintPage
+    ''' reads mConfigObj.
+    ''' </summary>
+    Public WriteOnly Property SpkrConfigObj()
+        Set(ByVal value)
+            mConfigObj = value
+            ' The window title shows the configuration name.
+            Text = mConfigObj.ConfigName
+            'Attach delegate function
+            m_PrintDocument = New Printing.PrintDocument
+            ' The print dialog and the preview share one document, so both render through the same
+            ' PrintPage handler.
+            PrintDialog1.Document = m_PrintDocument
+            PrintPreviewControl1.Document = m_PrintDocument
+
+        End Set
+    End Property
+    Public WriteOnly Property PrintBitmap() As System.Drawing.Bitmap
+        Set(ByVal Value As System.Drawing.Bitmap)
+            m_PrintBitmap = Value
+            m_PrintDocument = New Printing.PrintDocument
+            PrintDialog1.Document = m_PrintDocument
+            PrintPreviewControl1.Document = m_PrintDocument
+        End Set
+    End Property
+#End Region
+#Region "Event"
+    ''' <summary>
+    ''' HasMorePages is never set, so the report is always one page, and rows below the page bottom
+    ''' are not printed. Coordinates are in the default page units of the printing Graphics.
+    ''' </summary>
+    Private Sub m_PrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles m_PrintDocument.PrintPage
+        Dim Font As New System.Drawing.Font("Arial", 12)
+        Dim italicfont As New System.Drawing.Font("Arial", 9, FontStyle.Italic)
+        Dim FontBold As New System.Drawing.Font("Arial", 12, FontStyle.Bold)
+        Dim DrawFormat As New System.Drawing.StringFormat
+        Dim drawFormat2 As New System.Drawing.StringFormat
+        Dim Vertical As New System.Drawing.StringFormat
+        Dim textHeight As SizeF
+        Dim StringData As String
+        textHeight = Nothing
+        Dim XCoord As Integer = 90
+        Dim XCoord2 As Integer = 450
+        Dim YCoord As Integer = 50
+        Dim WidthBetween As Integer = 5
+        DrawFormat.LineAlignment = System.Drawing.StringAlignment.Near
+        DrawFormat.Alignment = System.Drawing.StringAlignment.Near
+        drawFormat2.LineAlignment = System.Drawing.StringAlignment.Center
+        drawFormat2.Alignment = System.Drawing.StringAlignment.Center
+        Vertical.FormatFlags = System.Drawing.StringFormatFlags.DirectionVertical
+        ' The hidden PictureBox1 exists only to hold the logo image, which is drawn scaled to 50
+        ' by 51.
+        e.Graphics.DrawImage(PictureBox1.Image, 30, 15, 50, 51)
+        e.Graphics.DrawString("DRADETIA Professional Ceiling Speaker Configurator", FontBold, New SolidBrush(Color.Black), 250, 10, DrawFormat)
+        textHeight = e.Graphics.MeasureString("Project Name: ", FontBold)
+        e.Graphics.DrawString("Project Name: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
+        e.Graphics.DrawString(mConfigObj.ConfigName, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+        ' YCoord is an Integer, so the measured height is rounded before it is added. Each row
+        ' advances by the bold label's height plus the 5-unit gap, not by the value's height.
+        YCoord += textHeight.Height + WidthBetween
+        textHeight = e.Graphics.MeasureString("Print Date: ", FontBold)
+        e.Graphics.DrawString("Print Date: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
+        ' The date is taken each time the page is rendered, so the preview and the printout each
+        ' use their own render time.
+        e.Graphics.DrawString(FormatDateTime(Now, DateFormat.LongDate), Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+        YCoord += textHeight.Height + WidthBetween
+
+        'configuration
+        Select Case mConfigObj.Config2
+            Case 0
+                textHeight = e.Graphics.MeasureString("Configuration: ", FontBold)
+                e.Graphics.DrawString("Configuration: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
+                e.Graphics.DrawString("Music Only", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+                YCoord += textHeight.Height + WidthBetween
+
+                textHeight = e.Graphics.MeasureString("Desired Sound Type: ", FontBold)
+                e.Graphics.DrawString("Desired Sound Type: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
+                e.Graphics.DrawString(mConfigObj.Config3text, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+                YCoord += textHeight.Height + WidthBetween
+            Case 1
+                textHeight = e.Graphics.MeasureString("Configuration: ", FontBold)
+                e.Graphics.DrawString("Configuration: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
+                e.Graphics.DrawString("Paging Only", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+                YCoord += textHeight.Height + WidthBetween
+
+                textHeight = e.Graphics.MeasureString("Desired Sound Type: ", FontBold)
+                e.Graphics.DrawString("Desired Sound Type: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
+                e.Graphics.DrawString(mConfigObj.Config3text, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+                YCoord += textHeight.Height + WidthBetween
+            Case 2
+                textHeight = e.Graphics.MeasureString("Configuration: ", FontBold)
+                e.Graphics.DrawString("Configuration: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
+                e.Graphics.DrawString("Music and Paging", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+                YCoord += textHeight.Height + WidthBetween
+
+                textHeight = e.Graphics.MeasureString("Desired Sound Type: ", FontBold)
+                e.Graphics.DrawString("Desired Sound Type: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
+                ' The four-line value block is measured, and its height replaces the label height
+                ' so the next row starts below the whole block.
+                textHeight = e.Graphics.MeasureString("---Music--" & vbLf & vbCr & mConfigObj.Config3text & vbLf & vbCr & "---Paging--" & vbLf & vbCr & mConfigObj.Config4text, Font)
+                e.Graphics.DrawString("---Music--" & vbLf & vbCr & mConfigObj.Config3text & vbLf & vbCr & "---Paging--" & vbLf & vbCr & mConfigObj.Config4text, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+                YCoord += textHeight.Height + WidthBetween
+        End Select
+
+        ' The level shown is the larger of the two numeric values, and a non-numeric value counts
+        ' as 0. For example, "85" and "" give 85dB.
+        Dim n1 As Integer = 0
+        Dim n2 As Integer = 0
+        Dim Nfinal As Integer = 0
+        If IsNumeric(mConfigObj.Config3) Then
+            n1 = mConfigObj.Config3
+        End If
+        If IsNumeric(mConfigObj.Config4) Then
+            n2 = mConfigObj.Config4
+        End If
+        If n1 > n2 Then
+            Nfinal = n1
+        End If
+        If n1 < n2 Then
+            Nfinal = n2
+        End If
+        If n1 = n2 Then
+            Nfinal = n1
+        End If
+        textHeight = e.Graphics.MeasureString("Recommended Minimum Sound Level (dB): ", FontBold)
+        e.Graphics.DrawString("Recommended Minimum Sound Level (dB): ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
+        e.Graphics.DrawString(Nfinal & "dB", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+        YCoord += textHeight.Height + WidthBetween
+
+        textHeight = e.Graphics.MeasureString("Room Dimensions: ", FontBold)
+        e.Graphics.DrawString("Room Dimensions: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
+        YCoord += textHeight.Height + WidthBetween
+        textHeight = e.Graphics.MeasureString("Room Floor Area: ", FontBold)
+        e.Graphics.DrawString("Room Floor Area: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
+        e.Graphics.DrawString(mConfigObj.Config5Len & " (Square " & UnitName & ")", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+        YCoord += textHeight.Height + WidthBetween
+        textHeight = e.Graphics.MeasureString("Width: ", FontBold)
+        e.Graphics.DrawString("Height: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
+        e.Graphics.DrawString(mConfigObj.Config5Ceiling & " (" & UnitName & ")", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+        YCoord += textHeight.Height + WidthBetween
+
+        ' This adds a blank gap the height of the previous row before the note text.
+        YCoord += textHeight.Height + WidthBetween
+        StringData = "Once a speaker model has been identified, please use the DRADETIA DSD program"
+        textHeight = e.Graphics.MeasureString(StringData, italicfont)
+        e.Graphics.DrawString(StringData, italicfont, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
+        YCoord += textHeight.Height + WidthBetween
+        StringData = "(available from the DRADETIAPro.com site) to more precisely compute quantity and placement"
+        textHeight = e.Graphics.MeasureString(StringData, italicfont)
+        e.Graphics.DrawString(StringData, italicfont, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
+        YCoord += textHeight.Height + WidthBetween
+
+        mConfigObj.SelectedSpeakers.Reset()
+        Dim SpeakerCount As Integer = 0
+        Dim NewSpkrA As NewSpkrConfig.ClsSpeaker
+        Dim NewSpkrC As String
+        Dim CalcSub As Object
+        Dim CalcSubSuper As Object
+        For Each NewSpkrA In mConfigObj.SelectedSpeakers
+            SpeakerCount += 1
+            e.Graphics.DrawLine(New Pen(Color.Black), XCoord, YCoord, XCoord + 600, YCoord)
+            YCoord += WidthBetween
+            textHeight = e.Graphics.MeasureString("Selected Speaker #" & SpeakerCount.ToString & ": ", FontBold)
+            e.Graphics.DrawString("Selected Speaker #" & SpeakerCount.ToString & ": ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
+            e.Graphics.DrawString(NewSpkrA.Model, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+            YCoord += textHeight.Height + WidthBetween
+            textHeight = e.Graphics.MeasureString("Tap Settings: ", FontBold)
+            e.Graphics.DrawString("Tap Settings: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
+            e.Graphics.DrawString(NewSpkrA.Tap, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+            YCoord += textHeight.Height + WidthBetween
+            textHeight = e.Graphics.MeasureString("Qty Required: ", FontBold)
+            e.Graphics.DrawString("Qty Required: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
+            e.Graphics.DrawString(NewSpkrA.TotalSpeakers, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+            YCoord += textHeight.Height + WidthBetween
+
+
+            'Spacing Distance
+            If Units = "metric" Then
+                ' Metric spacing is the square root of SqFt times 0.305, rounded to a whole
+                ' number, while the other branch keeps 2 decimals. For SqFt 100 this gives 6
+                ' metric, or 10 otherwise.
+                NewSpkrC = Math.Round(Math.Sqrt(NewSpkrA.SqFt * 0.305))
+            Else
+                NewSpkrC = Math.Round(Math.Sqrt(NewSpkrA.SqFt), 2)
+            End If
+            textHeight = e.Graphics.MeasureString("Spacing Distance: ", FontBold)
+            e.Graphics.DrawString("Spacing Distance: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
+            e.Graphics.DrawString(NewSpkrC & " (" & UnitName & ")", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+            YCoord += textHeight.Height + WidthBetween
+            textHeight = e.Graphics.MeasureString("Continuous SPL Capability (dB): ", FontBold)
+            e.Graphics.DrawString("Continuous SPL Capability (dB): ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
+            e.Graphics.DrawString(NewSpkrA.dB & "dB", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+            YCoord += textHeight.Height + WidthBetween
+            If mCalcSubWoofers = True Then
+                textHeight = e.Graphics.MeasureString("Extended Bass SubWoofers: ", FontBold)
+                e.Graphics.DrawString("Extended Bass SubWoofers: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
+                ' Math.Round rounds halves to even, so 20 speakers with multiplier 1 and ratio 8
+                ' give 2.5, which prints as 2. 12 speakers give 1.5, which prints as 2.
+                CalcSub = (NewSpkrA.TotalSpeakers * NewSpkrA.SubWooferRationMultiplier) / NewSpkrA.SubWooferRatio
+                e.Graphics.DrawString(Math.Round(CalcSub), Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+                YCoord += textHeight.Height + WidthBetween
+            End If
+            If mCalcSubWoofersSuper = True Then
+                textHeight = e.Graphics.MeasureString("Superior Bass SubWoofers: ", FontBold)
+                e.Graphics.DrawString("Superior Bass SubWoofers: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
+                CalcSubSuper = (NewSpkrA.TotalSpeakers * NewSpkrA.SubWooferRationMultiplierLoud) / NewSpkrA.SubWooferRatioLoud
+                e.Graphics.DrawString(Math.Round(CalcSubSuper), Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+                YCoord += textHeight.Height + WidthBetween
+            End If
+
+        Next
+
+    End Sub
+    Private Sub FrmPrintPreview_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        PrintPreviewControl1.Document = New Printing.PrintDocument
+        ' The preview always shows m_PrintDocument, so SpkrConfigObj must have been set before the
+        ' form loads.
+        PrintPreviewControl1.Document = m_PrintDocument
+        PrintPreviewControl1.Zoom = 0.75
+        ' Setting the text raises txtZoom_TextChanged, which sets the zoom to 1.0 and moves the
+        ' trackbar, so the preview opens at 100% and not at the 0.75 set just above.
+        txtZoom.Text = 100
+    End Sub
+    Private Sub MenuItem200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuZm200.Click
+        PrintPreviewControl1.Zoom = 2.0
+        ' Writing the text also moves the trackbar through txtZoom_TextChanged, which sets the
+        ' same zoom again.
+        txtZoom.Text = 200
+    End Sub
+    Private Sub MnuZm100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuZm100.Click
+        PrintPreviewControl1.Zoom = 1.0
+        txtZoom.Text = 100
+    End Sub
+    Private Sub mnuZm75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuZm75.Click
+        PrintPreviewControl1.Zoom = 0.75
+        txtZoom.Text = 75
+    End Sub
+    Private Sub FrmPrintPreview_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+        ' The preview stays 50 narrower and 100 shorter than the form's outer size, which leaves
+        ' room for the zoom controls and menu.
+        PrintPreviewControl1.Width = Me.Width - 50
+        PrintPreviewControl1.Height = Me.Height - 100
+    End Sub
+
+    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFileRevise.Click
+        'Revise Design
+        ShowWizardScreens(mConfigObj, True, False, False, Nothing)
+    End Sub
+
+    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFilePrint.Click
+        'print document
+        Try
+            ' This local dialog shadows the designer's PrintDialog1. Printing the preview's
+            ' document runs PrintPage again.
+            Dim PrintDialog1 As New PrintDialog
+            PrintDialog1.PrinterSettings = PrintSettings
+            PrintDialog1.Document = PrintPreviewControl1.Document
+            Dim myRes As DialogResult = PrintDialog1.ShowDialog()
+            If myRes = DialogResult.OK Then
+                PrintDialog1.Document.Print()
+            End If
+        Catch ex As Exception
+            MsgBox("Error printing document, please verify that at least one printer is installed")
+        Finally
+        End Try
+    End Sub
+
+    Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+        End If
+    End Sub
+
+    Private Sub MenuItem5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFileSave.Click
+        mConfigObj.SaveConfig()
+    End Sub
+
+    Private Sub MnuCustZoom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim myFrmCustZoom As New FrmCustomZoom
+        Try
+            Dim myRes As DialogResult = myFrmCustZoom.ShowDialog(Me)
+            If myRes = DialogResult.OK Then
+                PrintPreviewControl1.Zoom = myFrmCustZoom.GetZoom / 100
+            End If
+        Finally
+            myFrmCustZoom.Close()
+            myFrmCustZoom.Dispose()
+            myFrmCustZoom = Nothing
+        End Try
+
+    End Sub
+
+    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
+        ' The zoom itself is applied in txtZoom_TextChanged when this text changes.
+        txtZoom.Text = TrackBar1.Value
+    End Sub
+    Private Sub txtZoom_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtZoom.TextChanged
+        ' Empty or blank text is ignored and the zoom stays as it was. The handler runs on every
+        ' keystroke, so typing "25" applies 2% and then 25%.
+        If Len(Trim(txtZoom.Text)) > 0 Then
+            If Not IsNumeric(txtZoom.Text) Then
+                MessageBox.Show("Zoom value must be numeric, please try again", "Zoom Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ElseIf CInt(txtZoom.Text) < 1 Or CInt(txtZoom.Text) > 300 Then
+                MessageBox.Show("Zoom value must be between 1% and 300%, please try again", "Zoom Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            Else
+                ' The text is converted on assignment, so "150.5" puts the trackbar at 150 while
+                ' the zoom below becomes 1.505.
+                TrackBar1.Value = txtZoom.Text
+                PrintPreviewControl1.Zoom = CDbl(txtZoom.Text) / 100
+            End If
+        End If
+    End Sub
+
+    Private Sub mnuZm50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuZm50.Click
+        PrintPreviewControl1.Zoom = 0.5
+        txtZoom.Text = 50
+    End Sub
+#End Region
+End Class
