@@ -153,24 +153,25 @@ Public NotInheritable Class Globals
                 cfgw2.ConfigName = spkrconfigobj.ConfigName
                 cfgw2.SetLowAdd(spkrconfigobj.Config2_Low_add)
                 cfgw2.SetLowOnly(spkrconfigobj.Config2_Low_only)
-                cfgw2.Show()
                 ' MainForm must be set to an MDI container before the wizard runs, because every
-                ' screen is attached to it as a child.
+                ' screen is attached to it as a child. Each screen is attached before it is shown,
+                ' since Mono runs Load again when a shown form is moved into the MDI parent.
                 cfgw2.MdiParent = MainForm
+                cfgw2.Show()
             Case "WizConfig3"
                 Dim cfgw3 As New WizConfig3
                 CurrentForm = "WizConfig3"
                 cfgw3.NewSpeakerConfig = spkrconfigobj
                 cfgw3.SetRdo(spkrconfigobj.Config3)
-                cfgw3.Show()
                 cfgw3.MdiParent = MainForm
+                cfgw3.Show()
             Case "WizConfig4"
                 Dim cfgw4 As New WizConfig4
                 CurrentForm = "WizConfig4"
                 cfgw4.NewSpeakerConfig = spkrconfigobj
                 cfgw4.SetRdo(spkrconfigobj.Config4)
-                cfgw4.Show()
                 cfgw4.MdiParent = MainForm
+                cfgw4.Show()
             Case "WizConfig5"
                 Dim cfgw5 As New WizConfig5
                 CurrentForm = "WizConfig5"
@@ -178,14 +179,14 @@ Public NotInheritable Class Globals
                 cfgw5.RoomLength = spkrconfigobj.Config5Len 'Converted
                 cfgw5.RoomWidth = spkrconfigobj.Config5Width 'Converted
                 cfgw5.RoomHeight = spkrconfigobj.Config5Ceiling 'Converted
-                cfgw5.Show()
                 cfgw5.MdiParent = MainForm
+                cfgw5.Show()
             Case "WizConfig6"
                 Dim cfgw6 As New WizConfig6
                 CurrentForm = "WizConfig6"
                 cfgw6.NewSpeakerConfig = spkrconfigobj
-                cfgw6.Show()
                 cfgw6.MdiParent = MainForm
+                cfgw6.Show()
         End Select
         If _Result = System.Windows.Forms.DialogResult.OK Then
             'Get conditions by which we move to the next screen

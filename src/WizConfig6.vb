@@ -243,8 +243,8 @@ Public Class WizConfig6
             ' the report is generated.
             objForm.CalcSubWoofers = ChkCalcSubWoof.Checked
             objForm.CalcSubWoofersSuper = ChkCalcSubWoofSuper.Checked
-            objForm.Show()
             objForm.MdiParent = MainForm
+            objForm.Show()
         Finally
         End Try
     End Sub

@@ -175,10 +175,11 @@ Public Class WizSubConfig1
             myRTAForm.UseThisSpeaker = ThisSpkr
             myRTAForm.SpeakerCount = txtSpkrCount.Text
             myRTAForm.BuildReport()
-            ' The report is shown before it becomes an MDI child. Any failure in these steps is
-            ' swallowed, which leaves this dialog open.
-            myRTAForm.Show()
+            ' The report becomes an MDI child before it is shown, since Mono runs Load again when
+            ' a shown form is moved into the MDI parent. Any failure in these steps is swallowed,
+            ' which leaves this dialog open.
             myRTAForm.MdiParent = MainForm
+            myRTAForm.Show()
             Me.Close()
           Catch ex As Exception
           Finally

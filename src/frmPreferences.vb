@@ -56,7 +56,7 @@ Public Class frmPreferences
         Else
             ' The local Units hides the shared one, so the qualified name is needed to update the
             ' running value.
-            RENRETOR.Units = Units
+            Globals.Units = Units
         End If
 
         bSaved = WriteRegistryEntry("LH", txtLH.Text, Msg)
