@@ -113,7 +113,7 @@ Public Class FrmPrintPreview
 
                 textHeight = e.Graphics.MeasureString("Desired Sound Type: ", FontBold)
                 e.Graphics.DrawString("Desired Sound Type: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
-                e.Graphics.DrawString(mConfigObj.Config3text, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+                e.Graphics.DrawString(mConfigObj.Config4text, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
                 YCoord += textHeight.Height + WidthBetween
             Case 2
                 textHeight = e.Graphics.MeasureString("Configuration: ", FontBold)
@@ -204,10 +204,9 @@ Public Class FrmPrintPreview
 
             'Spacing Distance
             If Units = "metric" Then
-                ' Metric spacing is the square root of SqFt times 0.305, rounded to a whole
-                ' number, while the other branch keeps 2 decimals. For SqFt 100 this gives 6
-                ' metric, or 10 otherwise.
-                NewSpkrC = Math.Round(Math.Sqrt(NewSpkrA.SqFt * 0.305))
+                ' The spacing is the square root of SqFt in feet, times 0.305 for meters, to 2
+                ' decimals as on Step 5. For SqFt 100 this gives 3.05 metric, or 10 otherwise.
+                NewSpkrC = Math.Round(Math.Sqrt(NewSpkrA.SqFt) * 0.305, 2)
             Else
                 NewSpkrC = Math.Round(Math.Sqrt(NewSpkrA.SqFt), 2)
             End If
@@ -285,6 +284,9 @@ Public Class FrmPrintPreview
             PrintDialog1.Document = PrintPreviewControl1.Document
             Dim myRes As DialogResult = PrintDialog1.ShowDialog()
             If myRes = DialogResult.OK Then
+                ' Mono's preview leaves its own controller on the document; a standard controller sends
+                ' the page to the printer.
+                PrintDialog1.Document.PrintController = New Printing.StandardPrintController
                 PrintDialog1.Document.Print()
             End If
         Catch ex As Exception

@@ -256,6 +256,9 @@ Public Class FrmPrintPreviewSub
             If Dlgresult = Windows.Forms.DialogResult.OK Then
                 ' Printing raises PrintPage again, so the printed date and counts reflect the
                 ' values at print time.
+                ' Mono's preview leaves its own controller on the document; a standard controller sends
+                ' the page to the printer.
+                mPrintDialog.Document.PrintController = New Printing.StandardPrintController
                 mPrintDialog.Document.Print()
             End If
         Catch ex As Exception

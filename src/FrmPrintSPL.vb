@@ -153,11 +153,11 @@ Public Class FrmPrintSPL
 
 
             If Units = "metric" Then
-                ' For metric the result is rounded to a whole number, and otherwise to two
-                ' decimals. For example, with SqFt = 100 the metric branch gives Sqrt(30.5) =
-                ' 5.52, shown as 6, and the other branch gives 10. Any value other than "metric"
-                ' takes the second branch.
-                LeftColumnString = Math.Round(Math.Sqrt(Item.SqFt * 0.305))
+                ' The spacing is the square root of SqFt in feet, times 0.305 for meters, to two
+                ' decimals as on Step 5. For example, with SqFt = 100 the metric branch gives
+                ' 3.05 and the other branch gives 10. Any value other than "metric" takes the
+                ' second branch.
+                LeftColumnString = Math.Round(Math.Sqrt(Item.SqFt) * 0.305, 2)
             Else
                 LeftColumnString = Math.Round(Math.Sqrt(Item.SqFt), 2)
             End If
@@ -251,6 +251,9 @@ Public Class FrmPrintSPL
             PrintIt = PrintDialog.ShowDialog()
             If PrintIt = DialogResult.OK Then
 
+                ' Mono's preview leaves its own controller on the document; a standard controller sends
+                ' the page to the printer.
+                PrintDialog.Document.PrintController = New Printing.StandardPrintController
                 PrintDialog.Document.Print()
             End If
         Catch t As Exception

@@ -265,9 +265,12 @@ Partial Public Class NewSpkrConfig
         mResultsRefreshed = False
         Dim t As ClsSpeaker = Nothing
 
+        ' Each call starts a new list and walks the whole catalogue from its start, so every
+        ' speaker is listed once. Quantity is passed as 0, and the unit cost goes in the
+        ' total-cost argument.
+        mSpeakerResults = New ClsSpeakerModel("Results", "Results")
+        mControl.Reset()
         For Each t In mControl
-            ' Appends to whatever mSpeakerResults already holds. Quantity is passed as 0, and the
-            ' unit cost goes in the total-cost argument.
             mSpeakerResults.AddSpeaker(t.Model, t.SubWoofModel, t.SubWoofCalc, t.LowImp, t.CeilingHeight, t.Tap, t.dB, t.SqFt, 0, t.SubWooferRatio, t.SubWooferRationMultiplier _
                                        , t.SubWooferRatioLoud, t.SubWooferRationMultiplierLoud, t.Cost)
         Next

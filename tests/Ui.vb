@@ -1,3 +1,4 @@
+Imports System.Drawing.Printing
 Imports System.Linq
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -24,7 +25,34 @@ Friend Module Ui
         Dim Main As New FrmMain
         Main.Show()
         Application.DoEvents()
+        Watch()
         Return Main
+    End Function
+
+    Private WithEvents Watchdog As Timer
+    Private Unexpected As New List(Of String)
+    Private Lingering As New HashSet(Of Form)
+
+    ''' <summary>
+    ''' Closes a modal dialog that nothing answers, so that a failing test ends instead of waiting
+    ''' for a click; CloseAll then fails the test with the dialog's text.
+    ''' </summary>
+    Public Sub Watch()
+        If Watchdog Is Nothing Then Watchdog = New Timer With {.Interval = 1500}
+        Watchdog.Start()
+    End Sub
+
+    Private Sub Watchdog_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watchdog.Tick
+        Dim Open As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+        For Each Dialog As Form In Open.Where(Function(f) Lingering.Contains(f)).ToList()
+            Unexpected.Add(Describe(Dialog))
+            Dialog.Close()
+        Next
+        Lingering = New HashSet(Of Form)(Open)
+    End Sub
+
+    Private Function Describe(ByVal Dialog As Form) As String
+        Return Dialog.Text & ": " & String.Join(" ", Dialog.Controls.Cast(Of Control)().Select(Function(c) c.Text))
     End Function
 
     ''' <summary>
@@ -46,7 +74,7 @@ Friend Module Ui
         AddHandler Tick.Tick, Sub()
                                   For Each Dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                       If Dialog.Modal AndAlso Dialog.Visible AndAlso Handled.Add(Dialog) Then
-                                          Seen.Add(Dialog.Text & ": " & String.Join(" ", Dialog.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                                          Seen.Add(Describe(Dialog))
                                           Answer(Dialog)
                                       End If
                                   Next
@@ -68,11 +96,71 @@ Friend Module Ui
         Return Answering(Act, Sub(Dialog) Dialog.Close())
     End Function
 
+    ''' <summary>
+    ''' Walks File > New Configuration from Step 1 to Step 5 for the given use (0 music, 1 paging,
+    ''' 2 both), pressing Next on each screen, and returns Step 5.
+    ''' </summary>
+    Public Function ToStep5(ByVal Main As FrmMain, ByVal Use As Integer, Optional ByVal Music As Integer = 85, Optional ByVal Paging As Integer = 80,
+                            Optional ByVal Area As String = "1000", Optional ByVal Height As String = "10",
+                            Optional ByVal LowAdd As Boolean = False, Optional ByVal LowOnly As Boolean = False) As WizConfig6
+        Main.MnuFileNew.PerformClick()
+        Dim Step1 As WizConfig2 = Child(Of WizConfig2)(Main)
+        Step1.SetRdo(Use)
+        Step1.txtConfigName.Text = "Hall"
+        Step1.CheckLowAdd.Checked = LowAdd
+        Step1.CheckLowOnly.Checked = LowOnly
+        Step1.BtnNext.PerformClick()
+        If Use <> 1 Then
+            Dim Step2 As WizConfig3 = Child(Of WizConfig3)(Main)
+            Step2.SetRdo(Music)
+            Step2.BtnNext.PerformClick()
+        End If
+        If Use <> 0 Then
+            Dim Step3 As WizConfig4 = Child(Of WizConfig4)(Main)
+            Step3.SetRdo(Paging)
+            Step3.BtnNext.PerformClick()
+        End If
+        Dim Step4 As WizConfig5 = Child(Of WizConfig5)(Main)
+        Step4.txtArea.Text = Area
+        Step4.txtHeight.Text = Height
+        Step4.BtnNext.PerformClick()
+        Return Child(Of WizConfig6)(Main)
+    End Function
+
+    ''' <summary>
+    ''' Renders a report's document as a preview and returns its pages.
+    ''' </summary>
+    Public Function Pages(ByVal Document As PrintDocument) As PreviewPageInfo()
+        Dim Preview As New PreviewPrintController
+        Document.PrintController = Preview
+        Document.Print()
+        Return Preview.GetPreviewPageInfo()
+    End Function
+
+    ''' <summary>
+    ''' Presses a dialog's OK button.
+    ''' </summary>
+    Public Sub Accept(ByVal Dialog As Form)
+        If Dialog.AcceptButton IsNot Nothing Then
+            Dialog.AcceptButton.PerformClick()
+        Else
+            AllControls(Dialog).OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+        End If
+    End Sub
+
+    Public Function AllControls(ByVal Parent As Control) As IEnumerable(Of Control)
+        Return Parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
     Public Sub CloseAll()
+        If Watchdog IsNot Nothing Then Watchdog.Stop()
         For Each Open As Form In Application.OpenForms.Cast(Of Form)().ToList()
             Open.Dispose()
         Next
         Application.DoEvents()
+        Dim Left As String = String.Join(" | ", Unexpected)
+        Unexpected.Clear()
+        If Left <> "" Then Throw New Xunit.Sdk.XunitException("unanswered dialog: " & Left)
     End Sub
 
 End Module

@@ -1,0 +1,119 @@
+Imports System.Drawing
+Imports System.Linq
+
+Public Class ReportTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub GenerateReportOnStep5RendersOnePage()
+        Dim Main As FrmMain = Ui.StartMain()
+        Dim Step5 As WizConfig6 = Ui.ToStep5(Main, 0)
+        Step5.ChkCalcSubWoof.Checked = True
+        Step5.ChkCalcSubWoofSuper.Checked = True
+        Step5.Button1.PerformClick()
+        Dim Report As FrmPrintPreview = Ui.Child(Of FrmPrintPreview)(Main)
+        Assert.Equal("Hall", Report.Text)
+        Assert.Equal(1, Ui.Pages(Report.PrintPreviewControl1.Document).Length)
+    End Sub
+
+    <Fact>
+    Public Sub PrintSendsTheReportToThePrinter()
+        Dim Main As FrmMain = Ui.StartMain()
+        Ui.ToStep5(Main, 0).Button1.PerformClick()
+        Dim Report As FrmPrintPreview = Ui.Child(Of FrmPrintPreview)(Main)
+        Dim Before As Integer = PrinterJobs()
+        Dim Shown As List(Of String) = Ui.Answering(Sub() Report.MnuFilePrint.PerformClick(), AddressOf Ui.Accept)
+        Assert.Single(Shown)
+        Assert.Equal(Before + 1, PrinterJobs())
+    End Sub
+
+    ''' <summary>
+    ''' The number of jobs CUPS has taken, done or not.
+    ''' </summary>
+    Private Function PrinterJobs() As Integer
+        Dim Info As New Diagnostics.ProcessStartInfo("lpstat", "-W all -o") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using Lpstat As Diagnostics.Process = Diagnostics.Process.Start(Info)
+            Dim Lines As String = Lpstat.StandardOutput.ReadToEnd()
+            Lpstat.WaitForExit()
+            Return Lines.Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries).Length
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub PagingOnlyReportPrintsThePagingText()
+        Dim Main As FrmMain = Ui.StartMain()
+        Ui.ToStep5(Main, 1).Button1.PerformClick()
+        Dim Report As FrmPrintPreview = Ui.Child(Of FrmPrintPreview)(Main)
+        Dim Config As NewSpkrConfig = Main.MdiChildren.OfType(Of WizConfig6)().Last().NewSpeakerConfig
+        Dim WithText As Bitmap = Page(Report)
+        Config.Config4text = ""
+        Assert.False(SamePixels(WithText, Page(Report)), "the paging level's text is not on the page")
+    End Sub
+
+    <Fact>
+    Public Sub MetricSpacingIsPrintedToTwoDecimalsAsOnStep5()
+        Dim Main As FrmMain = Ui.StartMain("metric")
+        Dim Step5 As WizConfig6 = Ui.ToStep5(Main, 0, Area:="100", Height:="3")
+        Step5.Button1.PerformClick()
+        Dim Report As FrmPrintPreview = Ui.Child(Of FrmPrintPreview)(Main)
+        Dim Selected As NewSpkrConfig.ClsSpeakerModel = Step5.NewSpeakerConfig.SelectedSpeakers
+        Selected.Reset()
+        Selected.MoveNext()
+        Dim First As NewSpkrConfig.ClsSpeaker = CType(Selected.Current, NewSpkrConfig.ClsSpeaker)
+        ' 100 and 101 square feet are 3.05 and 3.07 meters apart, and both were 6 when rounded whole.
+        First.SqFt = 100
+        Dim At100 As Bitmap = Page(Report)
+        First.SqFt = 101
+        Assert.False(SamePixels(At100, Page(Report)), "the spacing did not change with the speaker's area")
+    End Sub
+
+    <Fact>
+    Public Sub SubwooferCalculatorReportRendersOnePage()
+        Dim Main As FrmMain = Ui.StartMain()
+        Ui.Answering(Sub() Main.MnuToolsSub.PerformClick(),
+                     Sub(Dialog)
+                         Dim Calc As WizSubConfig1 = CType(Dialog, WizSubConfig1)
+                         Calc.cbSpeakers.SelectedIndex = 1
+                         Calc.txtSpkrCount.Text = "12"
+                         Calc.Button1.PerformClick()
+                     End Sub)
+        Dim Report As FrmPrintPreviewSub = Ui.Child(Of FrmPrintPreviewSub)(Main)
+        Assert.Equal(1, Ui.Pages(Report.PrintPreviewControl1.Document).Length)
+    End Sub
+
+    <Fact>
+    Public Sub SpeakerListReportRendersOnePageAgainAndAgain()
+        Dim Main As FrmMain = Ui.StartMain()
+        Main.MnuToolsSPL.PerformClick()
+        Dim Report As FrmPrintSPL = Ui.Child(Of FrmPrintSPL)(Main)
+        Assert.Equal(1, Ui.Pages(Report.PrintPreviewControl1.Document).Length)
+        Assert.Equal(1, Ui.Pages(Report.PrintPreviewControl1.Document).Length)
+    End Sub
+
+    <Fact>
+    Public Sub GetAllListsEveryCatalogueSpeakerOnceOnEachCall()
+        Dim Config As New NewSpkrConfig
+        Dim Catalogue As Integer = Config.Speakers.Count
+        Assert.True(Catalogue > 100)
+        Assert.Equal(Catalogue, Config.GetAll().Count)
+        Assert.Equal(Catalogue, Config.GetAll().Count)
+    End Sub
+
+    Private Function Page(ByVal Report As FrmPrintPreview) As Bitmap
+        Return New Bitmap(Ui.Pages(Report.PrintPreviewControl1.Document)(0).Image)
+    End Function
+
+    Private Function SamePixels(ByVal A As Bitmap, ByVal B As Bitmap) As Boolean
+        For X As Integer = 0 To A.Width - 1 Step 2
+            For Y As Integer = 0 To A.Height - 1 Step 2
+                If A.GetPixel(X, Y) <> B.GetPixel(X, Y) Then Return False
+            Next
+        Next
+        Return True
+    End Function
+
+End Class
