@@ -88,7 +88,7 @@ Public Class FrmFAQ
 
     End Sub
 
-    Private Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrint.Click
+    Private Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrint.Click, MenuItem1.Click
         Dim FAQPDFFilePath As String
 
         FAQPDFFilePath = Application.StartupPath
