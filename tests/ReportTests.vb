@@ -51,7 +51,7 @@ Public Class ReportTests
         Dim Config As NewSpkrConfig = Main.MdiChildren.OfType(Of WizConfig6)().Last().NewSpeakerConfig
         Dim WithText As Bitmap = Page(Report)
         Config.Config4text = ""
-        Assert.False(SamePixels(WithText, Page(Report)), "the paging level's text is not on the page")
+        Assert.False(Ui.SamePixels(WithText, Page(Report)), "the paging level's text is not on the page")
     End Sub
 
     <Fact>
@@ -68,7 +68,7 @@ Public Class ReportTests
         First.SqFt = 100
         Dim At100 As Bitmap = Page(Report)
         First.SqFt = 101
-        Assert.False(SamePixels(At100, Page(Report)), "the spacing did not change with the speaker's area")
+        Assert.False(Ui.SamePixels(At100, Page(Report)), "the spacing did not change with the speaker's area")
     End Sub
 
     <Fact>
@@ -104,16 +104,7 @@ Public Class ReportTests
     End Sub
 
     Private Function Page(ByVal Report As FrmPrintPreview) As Bitmap
-        Return New Bitmap(Ui.Pages(Report.PrintPreviewControl1.Document)(0).Image)
-    End Function
-
-    Private Function SamePixels(ByVal A As Bitmap, ByVal B As Bitmap) As Boolean
-        For X As Integer = 0 To A.Width - 1 Step 2
-            For Y As Integer = 0 To A.Height - 1 Step 2
-                If A.GetPixel(X, Y) <> B.GetPixel(X, Y) Then Return False
-            Next
-        Next
-        Return True
+        Return Ui.FirstPage(Report.PrintPreviewControl1.Document)
     End Function
 
 End Class

@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports System.Drawing.Printing
 Imports System.Linq
 
@@ -51,7 +52,12 @@ Friend Module Ui
         Lingering = New HashSet(Of Form)(Open)
     End Sub
 
+    ''' <summary>
+    ''' A dialog's caption and text. Mono's message box draws its text itself, from a field.
+    ''' </summary>
     Private Function Describe(ByVal Dialog As Form) As String
+        Dim Message As Reflection.FieldInfo = Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If Message IsNot Nothing Then Return Dialog.Text & ": " & CStr(Message.GetValue(Dialog))
         Return Dialog.Text & ": " & String.Join(" ", Dialog.Controls.Cast(Of Control)().Select(Function(c) c.Text))
     End Function
 
@@ -136,6 +142,38 @@ Friend Module Ui
         Document.Print()
         Return Preview.GetPreviewPageInfo()
     End Function
+
+    ''' <summary>
+    ''' The first page of a report's document, as a bitmap.
+    ''' </summary>
+    Public Function FirstPage(ByVal Document As PrintDocument) As Bitmap
+        Return New Bitmap(Pages(Document)(0).Image)
+    End Function
+
+    Public Function SamePixels(ByVal A As Bitmap, ByVal B As Bitmap) As Boolean
+        For X As Integer = 0 To A.Width - 1 Step 2
+            For Y As Integer = 0 To A.Height - 1 Step 2
+                If A.GetPixel(X, Y) <> B.GetPixel(X, Y) Then Return False
+            Next
+        Next
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Types a path in a file dialog's name box and presses Save or Open.
+    ''' </summary>
+    Public Sub ChooseFile(ByVal Dialog As Form, ByVal Path As String)
+        AllControls(Dialog).OfType(Of ComboBox)().First(Function(c) Not c.Text.Contains("(*.csc)")).Text = Path
+        AllControls(Dialog).OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a link label's first link, as the mouse would.
+    ''' </summary>
+    Public Sub ClickLink(ByVal Link As LinkLabel)
+        Dim OnLinkClicked As Reflection.MethodInfo = GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        OnLinkClicked.Invoke(Link, {New LinkLabelLinkClickedEventArgs(Link.Links(0))})
+    End Sub
 
     ''' <summary>
     ''' Presses a dialog's OK button.
