@@ -28,8 +28,9 @@ Public Class FrmMain
         ShowWelcome = GetRegistryEntry("Welcome")
 
         If Units = "" Then
-            Dim Prefs As New frmPreferences
-            Prefs.ShowDialog(Me)
+            Using Prefs As New frmPreferences
+                Prefs.ShowDialog(Me)
+            End Using
         End If
         If ShowWelcome = "1" Then
             MessageBox.Show("Choose File > New Configuration to pick the ceiling speakers for a room, or File > Open Configuration to open a saved one.", "Welcome", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -52,8 +53,9 @@ Public Class FrmMain
     End Sub
 
     Private Sub MnuToolsSub_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuToolsSub.Click
-        Dim SubCalc As New WizSubConfig1
-        SubCalc.ShowDialog(Me)
+        Using SubCalc As New WizSubConfig1
+            SubCalc.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub MnuToolsSPL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuToolsSPL.Click
@@ -64,8 +66,9 @@ Public Class FrmMain
     End Sub
 
     Private Sub MnuToolsPrefs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuToolsPrefs.Click
-        Dim Prefs As New frmPreferences
-        Prefs.ShowDialog(Me)
+        Using Prefs As New frmPreferences
+            Prefs.ShowDialog(Me)
+        End Using
     End Sub
 
     Private Sub MnuHelpFAQ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuHelpFAQ.Click

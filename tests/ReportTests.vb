@@ -21,6 +21,46 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub SubwooferOptionsAddTheirCountsAndReviseDesignGoesBackToStep5()
+        Dim Main As FrmMain = Ui.StartMain()
+        Dim Step5 As WizConfig6 = Ui.ToStep5(Main, 0)
+        Step5.Button1.PerformClick()
+        Dim Plain As Bitmap = Page(Ui.Child(Of FrmPrintPreview)(Main))
+        Step5.ChkCalcSubWoof.Checked = True
+        Step5.Button1.PerformClick()
+        Dim Report As FrmPrintPreview = Ui.Child(Of FrmPrintPreview)(Main)
+        Dim WithSubwoofers As Bitmap = Page(Report)
+        Assert.False(Ui.SamePixels(Plain, WithSubwoofers), "the extended bass counts are not on the page")
+        Step5.ChkCalcSubWoofSuper.Checked = True
+        Step5.Button1.PerformClick()
+        Assert.False(Ui.SamePixels(WithSubwoofers, Page(Ui.Child(Of FrmPrintPreview)(Main))), "the superior bass counts are not on the page")
+
+        Step5.BtnCancel.PerformClick()
+        Report.MnuFileRevise.PerformClick()
+        Dim Revised As WizConfig6 = Ui.Child(Of WizConfig6)(Main)
+        Assert.NotSame(Step5, Revised)
+        Assert.Same(Step5.NewSpeakerConfig, Revised.NewSpeakerConfig)
+    End Sub
+
+    <Fact>
+    Public Sub ZoomBoxRefusesWhatIsNotAPercentAndMovesTheTrackbar()
+        Dim Main As FrmMain = Ui.StartMain()
+        Ui.ToStep5(Main, 0).Button1.PerformClick()
+        Dim Report As FrmPrintPreview = Ui.Child(Of FrmPrintPreview)(Main)
+        Assert.Equal(1.0, Report.PrintPreviewControl1.Zoom)
+        Report.txtZoom.Text = "150"
+        Assert.Equal(150, Report.TrackBar1.Value)
+        Assert.Equal(1.5, Report.PrintPreviewControl1.Zoom)
+        Assert.Equal({"Zoom Error: Zoom value must be numeric, please try again"}, Ui.Messages(Sub() Report.txtZoom.Text = "big"))
+        Assert.Equal({"Zoom Error: Zoom value must be between 1% and 300%, please try again"}, Ui.Messages(Sub() Report.txtZoom.Text = "400"))
+        Assert.Equal(1.5, Report.PrintPreviewControl1.Zoom)
+        Report.mnuZm50.PerformClick()
+        Assert.Equal("50", Report.txtZoom.Text)
+        Assert.Equal(50, Report.TrackBar1.Value)
+        Assert.Equal(0.5, Report.PrintPreviewControl1.Zoom)
+    End Sub
+
+    <Fact>
     Public Sub PrintSendsTheReportToThePrinter()
         Dim Main As FrmMain = Ui.StartMain()
         Ui.ToStep5(Main, 0).Button1.PerformClick()

@@ -14,4 +14,27 @@ Public Class StartTests
         Assert.Equal("meters", Globals.UnitName)
     End Sub
 
+    <Fact>
+    Public Sub StartWithNoUnitsStoredOpensPreferencesThenTheWelcome()
+        ' What CreateRegistryHive leaves on a first start: no units, and the welcome on.
+        Ui.Store("", Welcome:="1")
+        Dim Main As FrmMain = Nothing
+        Dim Shown As List(Of String) = Ui.Answering(Sub()
+                                                        Main = New FrmMain
+                                                        Main.Show()
+                                                    End Sub,
+                                                    Sub(Dialog)
+                                                        If TypeOf Dialog Is frmPreferences Then
+                                                            CType(Dialog, frmPreferences).BtnOK.PerformClick()
+                                                        Else
+                                                            Dialog.Close()
+                                                        End If
+                                                    End Sub)
+        Assert.Equal(2, Shown.Count)
+        Assert.StartsWith("Preferences: ", Shown(0))
+        Assert.StartsWith("Welcome: Choose File > New Configuration", Shown(1))
+        Assert.Equal("english", Globals.GetRegistryEntry("UNITS"))
+        Assert.Equal("english", Globals.Units)
+    End Sub
+
 End Class

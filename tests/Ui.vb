@@ -75,13 +75,21 @@ Friend Module Ui
     ''' </summary>
     Public Function Answering(ByVal Act As Action, ByVal Answer As Action(Of Form)) As List(Of String)
         Dim Seen As New List(Of String)
-        Dim Handled As New HashSet(Of Form)
+        Answer1(Act, Answer, Seen, New HashSet(Of Form))
+        Return Seen
+    End Function
+
+    ''' <summary>
+    ''' A timer does not tick again while its own handler waits on a dialog, so the answer to each
+    ''' dialog runs with a timer of its own, for the dialogs that it opens in turn.
+    ''' </summary>
+    Private Sub Answer1(ByVal Act As Action, ByVal Answer As Action(Of Form), ByVal Seen As List(Of String), ByVal Handled As HashSet(Of Form))
         Dim Tick As New Timer With {.Interval = 100}
         AddHandler Tick.Tick, Sub()
                                   For Each Dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                       If Dialog.Modal AndAlso Dialog.Visible AndAlso Handled.Add(Dialog) Then
                                           Seen.Add(Describe(Dialog))
-                                          Answer(Dialog)
+                                          Answer1(Sub() Answer(Dialog), Answer, Seen, Handled)
                                       End If
                                   Next
                               End Sub
@@ -92,8 +100,7 @@ Friend Module Ui
             Tick.Stop()
             Tick.Dispose()
         End Try
-        Return Seen
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Runs Act and closes every message box it shows, returning their texts.
