@@ -132,6 +132,8 @@ Public Class ReportTests
         Dim Report As FrmPrintSPL = Ui.Child(Of FrmPrintSPL)(Main)
         Assert.Equal(1, Ui.Pages(Report.PrintPreviewControl1.Document).Length)
         Assert.Equal(1, Ui.Pages(Report.PrintPreviewControl1.Document).Length)
+        Report.MnuFileRevise.PerformClick()
+        Assert.NotNull(Ui.Child(Of WizConfig6)(Main))
     End Sub
 
     <Fact>
