@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports System.Linq
-
 Public Class ReportTests
     Implements IDisposable
 

@@ -1,5 +1,3 @@
-Imports System.Linq
-
 ''' <summary>
 ''' The rules by which NewSpkrConfig.GetResults picks the speakers for Step 5.
 ''' </summary>

@@ -1,7 +1,3 @@
-Imports System.Drawing
-Imports System.Drawing.Printing
-Imports System.Linq
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>

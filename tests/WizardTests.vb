@@ -1,5 +1,3 @@
-Imports System.Linq
-
 Public Class WizardTests
     Implements IDisposable
 
