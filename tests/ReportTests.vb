@@ -6,19 +6,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub GenerateReportOnStep5RendersOnePage()
-        Dim Main As FrmMain = Ui.StartMain()
-        Dim Step5 As WizConfig6 = Ui.ToStep5(Main, 0)
-        Step5.ChkCalcSubWoof.Checked = True
-        Step5.ChkCalcSubWoofSuper.Checked = True
-        Step5.Button1.PerformClick()
-        Dim Report As FrmPrintPreview = Ui.Child(Of FrmPrintPreview)(Main)
-        Assert.Equal("Hall", Report.Text)
-        Assert.Equal(1, Ui.Pages(Report.PrintPreviewControl1.Document).Length)
-    End Sub
-
-    <Fact>
-    Public Sub SubwooferOptionsAddTheirCountsAndReviseDesignGoesBackToStep5()
+    Public Sub GenerateReportRendersOnePageWithTheSubwooferOptionsAndRevisesBackToStep5()
         Dim Main As FrmMain = Ui.StartMain()
         Dim Step5 As WizConfig6 = Ui.ToStep5(Main, 0)
         Step5.Button1.PerformClick()
@@ -30,7 +18,10 @@ Public Class ReportTests
         Assert.False(Ui.SamePixels(Plain, WithSubwoofers), "the extended bass counts are not on the page")
         Step5.ChkCalcSubWoofSuper.Checked = True
         Step5.Button1.PerformClick()
-        Assert.False(Ui.SamePixels(WithSubwoofers, Page(Ui.Child(Of FrmPrintPreview)(Main))), "the superior bass counts are not on the page")
+        Dim WithBoth As FrmPrintPreview = Ui.Child(Of FrmPrintPreview)(Main)
+        Assert.Equal("Hall", WithBoth.Text)
+        Assert.Equal(1, Ui.Pages(WithBoth.PrintPreviewControl1.Document).Length)
+        Assert.False(Ui.SamePixels(WithSubwoofers, Page(WithBoth)), "the superior bass counts are not on the page")
 
         Step5.BtnCancel.PerformClick()
         Report.MnuFileRevise.PerformClick()

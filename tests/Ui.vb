@@ -29,18 +29,19 @@ Friend Module Ui
     Private WithEvents Watchdog As Timer
     Private Unexpected As New List(Of String)
     Private Lingering As New HashSet(Of Form)
+    Private Answered As New HashSet(Of Form)
 
     ''' <summary>
     ''' Closes a modal dialog that nothing answers, so that a failing test ends instead of waiting
     ''' for a click; CloseAll then fails the test with the dialog's text.
     ''' </summary>
-    Public Sub Watch()
+    Private Sub Watch()
         If Watchdog Is Nothing Then Watchdog = New Timer With {.Interval = 1500}
         Watchdog.Start()
     End Sub
 
     Private Sub Watchdog_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watchdog.Tick
-        Dim Open As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+        Dim Open As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible AndAlso Not Answered.Contains(f)).ToList()
         For Each Dialog As Form In Open.Where(Function(f) Lingering.Contains(f)).ToList()
             Unexpected.Add(Describe(Dialog))
             Dialog.Close()
@@ -71,7 +72,7 @@ Friend Module Ui
     ''' </summary>
     Public Function Answering(ByVal Act As Action, ByVal Answer As Action(Of Form)) As List(Of String)
         Dim Seen As New List(Of String)
-        Answer1(Act, Answer, Seen, New HashSet(Of Form))
+        AnswerEach(Act, Answer, Seen)
         Return Seen
     End Function
 
@@ -79,13 +80,13 @@ Friend Module Ui
     ''' A timer does not tick again while its own handler waits on a dialog, so the answer to each
     ''' dialog runs with a timer of its own, for the dialogs that it opens in turn.
     ''' </summary>
-    Private Sub Answer1(ByVal Act As Action, ByVal Answer As Action(Of Form), ByVal Seen As List(Of String), ByVal Handled As HashSet(Of Form))
+    Private Sub AnswerEach(ByVal Act As Action, ByVal Answer As Action(Of Form), ByVal Seen As List(Of String))
         Dim Tick As New Timer With {.Interval = 100}
         AddHandler Tick.Tick, Sub()
                                   For Each Dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                      If Dialog.Modal AndAlso Dialog.Visible AndAlso Handled.Add(Dialog) Then
+                                      If Dialog.Modal AndAlso Dialog.Visible AndAlso Answered.Add(Dialog) Then
                                           Seen.Add(Describe(Dialog))
-                                          Answer1(Sub() Answer(Dialog), Answer, Seen, Handled)
+                                          AnswerEach(Sub() Answer(Dialog), Answer, Seen)
                                       End If
                                   Next
                               End Sub
@@ -201,6 +202,7 @@ Friend Module Ui
         Application.DoEvents()
         Dim Left As String = String.Join(" | ", Unexpected)
         Unexpected.Clear()
+        Answered.Clear()
         If Left <> "" Then Throw New Xunit.Sdk.XunitException("unanswered dialog: " & Left)
     End Sub
 
