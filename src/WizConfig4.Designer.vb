@@ -172,7 +172,6 @@ Partial Class WizConfig4
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(230, Byte), Integer), CType(CType(230, Byte), Integer), CType(CType(230, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(654, 627)
         Me.ControlBox = False
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.BtnCancel)
@@ -185,6 +184,7 @@ Partial Class WizConfig4
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "CSC New Configuration Step 3"
+        Me.ClientSize = New System.Drawing.Size(654, 627)
         Me.GroupBox1.ResumeLayout(False)
         Me.ResumeLayout(False)
 

@@ -746,7 +746,6 @@ Partial Class WizConfig6
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.FromArgb(230, 230, 230)
-        Me.ClientSize = New System.Drawing.Size(654, 627)
         Me.ControlBox = False
         Me.Controls.Add(Me.LinkLabel1)
         Me.Controls.Add(Me.ChkCalcSubWoofSuper)
@@ -771,6 +770,7 @@ Partial Class WizConfig6
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "CSC New Configuration Step 5"
+        Me.ClientSize = New System.Drawing.Size(654, 627)
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox1.ResumeLayout(False)
         Me.ResumeLayout(False)

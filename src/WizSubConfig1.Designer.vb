@@ -395,7 +395,6 @@ Partial Class WizSubConfig1
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(230, Byte), Integer), CType(CType(230, Byte), Integer), CType(CType(230, Byte), Integer))
-        Me.ClientSize = New System.Drawing.Size(654, 355)
         Me.ControlBox = False
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.LinkLabel1)
@@ -414,6 +413,7 @@ Partial Class WizSubConfig1
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "CSC SubWoofer Calculator"
+        Me.ClientSize = New System.Drawing.Size(654, 355)
         Me.GroupBox1.ResumeLayout(False)
         Me.ResumeLayout(False)
 

@@ -26,7 +26,9 @@ Public Class SubwooferTests
     Public Sub CalculatorGivesTheSubwooferCountsAtLeastOneAndRefusesAWrongCount()
         Dim Main As FrmMain = Ui.StartMain()
         Dim Listed, Model, Extended, Superior, FewExtended, FewSuperior As String
+        Dim Cut As New List(Of String)
         Dim Messages As List(Of String) = WithCalculator(Main, Sub(Calc)
+                                                                   Cut.AddRange(Ui.CutButtons(Calc))
                                                                    ' 8124 at its 6W tap: one subwoofer for 2 speakers, or for each speaker.
                                                                    Calc.cbSpeakers.SelectedIndex = 1
                                                                    Listed = CStr(Calc.cbSpeakers.SelectedItem)
@@ -52,6 +54,7 @@ Public Class SubwooferTests
         Assert.Equal("1", FewExtended)
         Assert.Equal("1", FewSuperior)
         Assert.Equal({"Error: Number of speakers must be enetered and must be numeric"}, Messages)
+        Assert.Empty(Cut)
     End Sub
 
     <Fact>

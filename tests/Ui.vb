@@ -190,6 +190,13 @@ Friend Module Ui
         End If
     End Sub
 
+    ''' <summary>
+    ''' The visible buttons of a shown form that reach below its client area.
+    ''' </summary>
+    Public Function CutButtons(ByVal Shown As Form) As List(Of String)
+        Return AllControls(Shown).OfType(Of Button)().Where(Function(b) b.Visible AndAlso Shown.PointToClient(b.Parent.PointToScreen(New Point(0, b.Bottom))).Y > Shown.ClientSize.Height).Select(Function(b) Shown.Name & "." & b.Name).ToList()
+    End Function
+
     Public Function AllControls(ByVal Parent As Control) As IEnumerable(Of Control)
         Return Parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function

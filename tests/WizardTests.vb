@@ -6,10 +6,16 @@ Public Class WizardTests
     End Sub
 
     ''' <summary>
+    ''' The buttons cut off at the bottom of the screens that Screen saw.
+    ''' </summary>
+    Private Cut As New List(Of String)
+
+    ''' <summary>
     ''' The screen on show, by its form name.
     ''' </summary>
     Private Function Screen(ByVal Main As FrmMain) As String
         Application.DoEvents()
+        Cut.AddRange(Ui.CutButtons(Main.MdiChildren.Last()))
         Return Main.MdiChildren.Last().Name
     End Function
 
@@ -46,6 +52,7 @@ Public Class WizardTests
         Back.Add(Screen(Main))
         Back.Reverse()
         Assert.Equal(Route, String.Join(" ", Back))
+        Assert.Empty(Cut)
         Assert.Equal("Hall", Ui.Child(Of WizConfig2)(Main).txtConfigName.Text)
         Assert.Single(Main.MdiChildren)
     End Sub
