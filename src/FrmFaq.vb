@@ -98,7 +98,12 @@ Public Class FrmFAQ
         FAQPDFFilePath = FAQPDFFilePath & "\CSCInstructions.pdf"
 
         Try
-            System.Diagnostics.Process.Start(FAQPDFFilePath)
+            ' Mono's Process.Start opens no document: on Unix the desktop's opener takes the PDF.
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                System.Diagnostics.Process.Start("xdg-open", """" & FAQPDFFilePath.Replace("\", "/") & """")
+            Else
+                System.Diagnostics.Process.Start(FAQPDFFilePath)
+            End If
 
         Catch TestError As Exception
             MsgBox("Error Returned opening FAQ PDF file, this file requires ADOBE Reader.", , "FAQ PDF")
