@@ -341,6 +341,7 @@ Public Class FrmPrintPreviewSub
         ' this form's count.
         frmWiz1.UseThisSpeaker = mUseThisSpeaker
         frmWiz1.ShowDialog()
+        frmWiz1.Dispose()
         Exit Sub
 
     End Sub

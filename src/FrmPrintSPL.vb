@@ -17,6 +17,8 @@ Public Class FrmPrintSPL
 
     Private mConfigObj As NewSpkrConfig
     Private mCalcSubWoofers As Boolean = False
+    ' The number of speakers already drawn on earlier pages of the print in progress.
+    Private mNextSpeaker As Integer = 0
 
     'print bitmap to screen
     Private Declare Auto Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Boolean
@@ -119,11 +121,17 @@ Public Class FrmPrintSPL
         Dim ModList As NewSpkrConfig.ClsSpeakerModel
         ModList = Me.mConfigObj.GetAll
         Dim i As Integer = 0
-        ' Every speaker is drawn on one page, because HasMorePages is never set. A long list keeps
-        ' going past the bottom edge.
+        ' Each page goes on from the first speaker not yet drawn. A speaker whose rows would pass
+        ' the bottom margin starts the next page, and the last page starts the next print afresh.
         For Each Item As NewSpkrConfig.ClsSpeaker In ModList
             ' The numbering shown on the page starts at 1.
             i += 1
+            If i <= mNextSpeaker Then Continue For
+            If YL + PadValue + 6 * (Size.Height + PadValue) > e.MarginBounds.Bottom Then
+                mNextSpeaker = i - 1
+                e.HasMorePages = True
+                Exit Sub
+            End If
             e.Graphics.DrawLine(New Pen(Color.Black), Y, YL, Y + 600, YL)
             YL += PadValue
             Size = e.Graphics.MeasureString("Selected Speaker #" & i.ToString & ": ", headerFont)
@@ -194,6 +202,7 @@ Public Class FrmPrintSPL
             End If
 
         Next
+        mNextSpeaker = 0
 
     End Sub
     Private Sub FrmPrintPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

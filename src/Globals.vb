@@ -385,6 +385,7 @@ Public NotInheritable Class Globals
             bHiveExists = False
         Else
             bHiveExists = True
+            regkey.Close()
         End If
         Return bHiveExists
 
@@ -403,6 +404,7 @@ Public NotInheritable Class Globals
             sKey = ""
         Else
             sKey = regkey.GetValue(SubKey, "").ToString
+            regkey.Close()
         End If
 
         Return sKey
@@ -426,6 +428,8 @@ Public NotInheritable Class Globals
             regkey.SetValue("Units", "")
             regkey.SetValue("LH", "")
             regkey.SetValue("Welcome", "1")
+            regkey.Close()
+            rewkey.Close()
         Catch ex As Exception
             CreateRegistryHive = False
             RtnErr = ex.Message
@@ -445,6 +449,7 @@ Public NotInheritable Class Globals
             'Subkey now exists and can be referenced and changed
             regkey = regkey.OpenSubKey("Software\\JBLPRO_CSC\\", True)
             regkey.SetValue(SubKey, SubValue)
+            regkey.Close()
         Catch ex As Exception
             WriteRegistryEntry = False
             rtnErr = ex.Message

@@ -224,6 +224,8 @@ Partial Public Class NewSpkrConfig
                               Optional ByVal SubWooferRationMultiplierLoud As Integer = 1, _
                               Optional ByVal Cost As Double = 0)
             ' TotalVariance always starts at 0 here. Cost is the value that Sort orders by.
+            ' CeilingHeight is in feet, as stored; a copy of a speaker divides its CeilingHeight by
+            ' 0.305 in metric mode, where the getter reads metres.
             Dim NewSpeaker As New ClsSpeaker(Model, SubWoofModel, SubWoofCalc, LowImp, CeilingHeight, Tap, dB, Sqft, _
                                              TotalSpeakers, SubWooferRatio, SubWooferRationMultiplier, _
                                              SubWooferRatioLoud, SubWooferRationMultiplierLoud, 0, Cost)
@@ -273,10 +275,9 @@ Partial Public Class NewSpkrConfig
         End Sub
 
         Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
-            ' Returns this same object without calling Reset, so the position carries over. A
-            ' second For Each over the same list sees nothing unless Reset is called first, and
-            ' two loops cannot run over it at once.
-            Return Me
+            ' Each For Each gets its own position over the filled entries, so a list can be walked
+            ' again, or inside another loop over it. Reset, MoveNext and Current serve direct use.
+            Return Linq.Enumerable.Take(mSpeakers, UpperBnd).GetEnumerator()
         End Function
 
     End Class
@@ -394,8 +395,11 @@ Partial Public Class NewSpkrConfig
                 Return mCeilingHeight
             End Get
             Set (ByVal Value As Double)
-                ' The value is stored exactly as given, with no unit conversion. In metric mode,
-                ' writing back a value that was read converts it a second time on the next read.
+                ' In metric mode the value is in metres, as the getter returns it, and is stored
+                ' back in feet, so a value read and written back stays the same.
+                If Globals.Units = "metric" Then
+                    Value = Value / 0.305
+                End If
                 mCeilingHeight = Value
             End Set
         End Property
@@ -826,9 +830,9 @@ Public Class NewSubConfig
         End Sub
 
         Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
-            ' Returns this same object without resetting ptr, so Reset must be called before
-            ' enumerating the list again.
-            Return Me
+            ' Each For Each gets its own position over the filled slots, so the list can be
+            ' enumerated again without Reset.
+            Return Linq.Enumerable.Take(mSpeakers, UpperBnd).GetEnumerator()
         End Function
     End Class
     '

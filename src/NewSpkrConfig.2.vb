@@ -75,7 +75,7 @@ Partial Public Class NewSpkrConfig
         ' −3. So 91 at 6W becomes 88 at 3W on the row at 8, and 79 becomes 76 on the row at 20.
         ' The eighth argument and the last argument stay the same across all tap groups of one
         ' model.
-        mControl.AddSpeaker("8124 (70V/100V, non-plenum)", "Control 19CST Subwoofer", True, False, 8, "3W tap", 88, 158, 0, 100, 37, 4, 3, 32)
+        mControl.AddSpeaker("8124 (70V/100V, non-plenum)", "Control 19CST Subwoofer", True, False, 8, "3W tap", 88, 158, 0, 8, 3, 4, 3, 32)
         mControl.AddSpeaker("8124 (70V/100V, non-plenum)", "Control 19CST Subwoofer", False, False, 9, "3W tap", 86, 245, 0, 8, 3, 4, 3, 32)
         mControl.AddSpeaker("8124 (70V/100V, non-plenum)", "Control 19CST Subwoofer", False, False, 10, "3W tap", 85, 355, 0, 8, 3, 4, 3, 32)
         mControl.AddSpeaker("8124 (70V/100V, non-plenum)", "Control 19CST Subwoofer", False, False, 11, "3W tap", 84, 483, 0, 8, 3, 4, 3, 32)
@@ -321,6 +321,7 @@ Partial Public Class NewSpkrConfig
         ' row: 89 → 86 on the row at 8.
         mControl.AddSpeaker("Control 24CT (for 70V/100V systems)", "Control 19CST Subwoofer", True, False, 8, "3.7W tap (for 70V systems only)", "86", 73, 0, 8, 1, 4, 1, 128)
         mControl.AddSpeaker("Control 24CT (for 70V/100V systems)", "Control 19CST Subwoofer", False, False, 9, "3.7W tap (for 70V systems only)", "84", 138, 0, 8, 1, 4, 1, 128)
+        mControl.AddSpeaker("Control 24CT (for 70V/100V systems)", "Control 19CST Subwoofer", False, False, 10, "3.7W tap (for 70V systems only)", "83", 198, 0, 8, 1, 4, 1, 128)
         mControl.AddSpeaker("Control 24CT (for 70V/100V systems)", "Control 19CST Subwoofer", False, False, 11, "3.7W tap (for 70V systems only)", "81", 269, 0, 8, 1, 4, 1, 128)
         mControl.AddSpeaker("Control 24CT (for 70V/100V systems)", "Control 19CST Subwoofer", False, False, 12, "3.7W tap (for 70V systems only)", "80", 356, 0, 8, 1, 4, 1, 128)
         mControl.AddSpeaker("Control 24CT (for 70V/100V systems)", "Control 19CST Subwoofer", False, False, 13, "3.7W tap (for 70V systems only)", "79", 453, 0, 8, 1, 4, 1, 128)
@@ -397,8 +398,8 @@ Partial Public Class NewSpkrConfig
         mControl.AddSpeaker("Control 26CT (for 70V/100V systems)", "Control 19CST Subwoofer", True, False, 8, "7.5W tap (for 70V systems only)", "92", 73, 0, 4, 1, 2, 1, 172)
         mControl.AddSpeaker("Control 26CT (for 70V/100V systems)", "Control 19CST Subwoofer", False, False, 9, "7.5W tap (for 70V systems only)", "90", 113, 0, 4, 1, 2, 1, 172)
         mControl.AddSpeaker("Control 26CT (for 70V/100V systems)", "Control 19CST Subwoofer", False, False, 10, "7.5W tap (for 70V systems only)", "89", 164, 0, 4, 1, 2, 1, 172)
-        mControl.AddSpeaker("Control 26CT (for 70V/100V systems)", "Control 19CST Subwoofer", False, False, 11, "7.5W tap (for 70VV systems only)", "87", 223, 0, 4, 1, 2, 1, 172)
-        mControl.AddSpeaker("Control 26CT (for 70V/100V systems)", "Control 19CST Subwoofer", False, False, 12, "7.5W tap (for 70VV systems only)", "86", 287, 0, 4, 1, 2, 1, 172)
+        mControl.AddSpeaker("Control 26CT (for 70V/100V systems)", "Control 19CST Subwoofer", False, False, 11, "7.5W tap (for 70V systems only)", "87", 223, 0, 4, 1, 2, 1, 172)
+        mControl.AddSpeaker("Control 26CT (for 70V/100V systems)", "Control 19CST Subwoofer", False, False, 12, "7.5W tap (for 70V systems only)", "86", 287, 0, 4, 1, 2, 1, 172)
         mControl.AddSpeaker("Control 26CT (for 70V/100V systems)", "Control 19CST Subwoofer", False, False, 13, "7.5W tap (for 70V systems only)", "85", 370, 0, 4, 1, 2, 1, 172)
         mControl.AddSpeaker("Control 26CT (for 70V/100V systems)", "Control 19CST Subwoofer", False, False, 14, "7.5W tap (for 70V systems only)", "84", 453, 0, 4, 1, 2, 1, 172)
         mControl.AddSpeaker("Control 26CT (for 70V/100V systems)", "Control 19CST Subwoofer", False, False, 15, "7.5W tap (for 70V systems only)", "83", 541, 0, 4, 1, 2, 1, 172)
@@ -965,7 +966,7 @@ Partial Public Class NewSpkrConfig
         mControl.AddSpeaker("Control 321CT", "Control 312CS Subwoofer", False, False, 14, "8.5W tap (for 70V systems only)", 89, 269, 0, 8, 1, 8, 1, 435)
         mControl.AddSpeaker("Control 321CT", "Control 312CS Subwoofer", False, False, 15, "8.5W tap (for 70V systems only)", 88, 319, 0, 8, 1, 8, 1, 435)
         mControl.AddSpeaker("Control 321CT", "Control 312CS Subwoofer", False, False, 16, "8.5W tap (for 70V systems only)", 87, 384, 0, 8, 1, 8, 1, 435)
-        mControl.AddSpeaker("Control 321CT", "Control 312CS Subwoofer", False, False, 17, "8.5W tap (for 70VV systems only)", 87, 453, 0, 8, 1, 8, 1, 435)
+        mControl.AddSpeaker("Control 321CT", "Control 312CS Subwoofer", False, False, 17, "8.5W tap (for 70V systems only)", 87, 453, 0, 8, 1, 8, 1, 435)
         mControl.AddSpeaker("Control 321CT", "Control 312CS Subwoofer", False, False, 18, "8.5W tap (for 70V systems only)", 86, 517, 0, 8, 1, 8, 1, 435)
         mControl.AddSpeaker("Control 321CT", "Control 312CS Subwoofer", False, False, 19, "8.5W tap (for 70V systems only)", 86, 595, 0, 8, 1, 8, 1, 435)
         mControl.AddSpeaker("Control 321CT", "Control 312CS Subwoofer", False, False, 20, "8.5W tap (for 70V systems only)", 85, 693, 0, 8, 1, 8, 1, 435)

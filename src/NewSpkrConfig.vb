@@ -76,7 +76,7 @@ Partial Public Class NewSpkrConfig
         Dim vars() As String
         Dim mString As String
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' True means only that a file was chosen; it is set before the contents are read.
+            ' True means a file was chosen; it turns False if the contents cannot be read.
             OpenConfig = True
             FileStream = New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
             ReDim ByteData(FileStream.Length - 1)
@@ -91,7 +91,8 @@ Partial Public Class NewSpkrConfig
             Try
                 ' With Option Strict Off, these strings are converted implicitly to Integer,
                 ' Boolean and Double. The Booleans must read "True" or "False", as written by
-                ' ToString in SaveConfig.
+                ' ToString in SaveConfig. A file that is empty, short or does not convert shows a
+                ' message and returns False, so its half-read values are not opened.
                 mConfig2 = vars(0)
                 mConfig2_Low_add = vars(1)
                 mConfig2_Low_Only = vars(2)
@@ -104,6 +105,9 @@ Partial Public Class NewSpkrConfig
                 mConfig5Ceiling = vars(9)
                 mConfigName = vars(10)
 
+            Catch ex As Exception
+                OpenConfig = False
+                MsgBox("Error opening configuration, please verify that the file is a saved configuration")
             Finally
             End Try
         Else
@@ -210,7 +214,7 @@ Partial Public Class NewSpkrConfig
                                         End If
                                     Next
                                     If go Then
-                                        mSpeakerResults.AddSpeaker(mSpkr.Model, mSpkr.SubWoofModel, False, mSpkr.LowImp, mSpkr.CeilingHeight, mSpkr.Tap, mSpkr.dB, mSpkr.SqFt, SpkrQty, mSpkr.SubWooferRatio, mSpkr.SubWooferRationMultiplier, mSpkr.SubWooferRatioLoud, mSpkr.SubWooferRationMultiplierLoud, SpkrTotCost)
+                                        mSpeakerResults.AddSpeaker(mSpkr.Model, mSpkr.SubWoofModel, False, mSpkr.LowImp, mSpkr.CeilingHeight / If(Units = "metric", 0.305, 1), mSpkr.Tap, mSpkr.dB, mSpkr.SqFt, SpkrQty, mSpkr.SubWooferRatio, mSpkr.SubWooferRationMultiplier, mSpkr.SubWooferRatioLoud, mSpkr.SubWooferRationMultiplierLoud, SpkrTotCost)
                                     End If
                                 End If
                             End If
@@ -229,7 +233,7 @@ Partial Public Class NewSpkrConfig
                                         End If
                                     Next
                                     If go Then
-                                        mSpeakerResults.AddSpeaker(mSpkr.Model, mSpkr.SubWoofModel, False, mSpkr.LowImp, mSpkr.CeilingHeight, mSpkr.Tap, mSpkr.dB, mSpkr.SqFt, SpkrQty, mSpkr.SubWooferRatio, mSpkr.SubWooferRationMultiplier, mSpkr.SubWooferRatioLoud, mSpkr.SubWooferRationMultiplierLoud, SpkrTotCost)
+                                        mSpeakerResults.AddSpeaker(mSpkr.Model, mSpkr.SubWoofModel, False, mSpkr.LowImp, mSpkr.CeilingHeight / If(Units = "metric", 0.305, 1), mSpkr.Tap, mSpkr.dB, mSpkr.SqFt, SpkrQty, mSpkr.SubWooferRatio, mSpkr.SubWooferRationMultiplier, mSpkr.SubWooferRatioLoud, mSpkr.SubWooferRationMultiplierLoud, SpkrTotCost)
                                     End If
                                 ElseIf mConfig2_Low_add Then
                                     Dim go As Boolean = True
@@ -240,7 +244,7 @@ Partial Public Class NewSpkrConfig
                                         End If
                                     Next
                                     If go Then
-                                        mSpeakerResults.AddSpeaker(mSpkr.Model, mSpkr.SubWoofModel, False, mSpkr.LowImp, mSpkr.CeilingHeight, mSpkr.Tap, mSpkr.dB, mSpkr.SqFt, SpkrQty, mSpkr.SubWooferRatio, mSpkr.SubWooferRationMultiplier, mSpkr.SubWooferRatioLoud, mSpkr.SubWooferRationMultiplierLoud, SpkrTotCost)
+                                        mSpeakerResults.AddSpeaker(mSpkr.Model, mSpkr.SubWoofModel, False, mSpkr.LowImp, mSpkr.CeilingHeight / If(Units = "metric", 0.305, 1), mSpkr.Tap, mSpkr.dB, mSpkr.SqFt, SpkrQty, mSpkr.SubWooferRatio, mSpkr.SubWooferRationMultiplier, mSpkr.SubWooferRatioLoud, mSpkr.SubWooferRationMultiplierLoud, SpkrTotCost)
                                     End If
                                 End If
                             End If
@@ -271,7 +275,7 @@ Partial Public Class NewSpkrConfig
         mSpeakerResults = New ClsSpeakerModel("Results", "Results")
         mControl.Reset()
         For Each t In mControl
-            mSpeakerResults.AddSpeaker(t.Model, t.SubWoofModel, t.SubWoofCalc, t.LowImp, t.CeilingHeight, t.Tap, t.dB, t.SqFt, 0, t.SubWooferRatio, t.SubWooferRationMultiplier _
+            mSpeakerResults.AddSpeaker(t.Model, t.SubWoofModel, t.SubWoofCalc, t.LowImp, t.CeilingHeight / If(Units = "metric", 0.305, 1), t.Tap, t.dB, t.SqFt, 0, t.SubWooferRatio, t.SubWooferRationMultiplier _
                                        , t.SubWooferRatioLoud, t.SubWooferRationMultiplierLoud, t.Cost)
         Next
 

@@ -112,10 +112,10 @@ Public Class NewSpkrConfigBackup
 
 
     ''' <summary>
-    ''' Returns True whenever a file was chosen, and False only when the dialog is cancelled. Fields
-    ''' are set directly, bypassing the property setters. So Config2's clearing of Config3 or
-    ''' Config4 and the pairing of the two _Low flags are not applied, and the two flags can load
-    ''' with different values.
+    ''' Returns True when a file was chosen and read, and False when the dialog is cancelled or the
+    ''' file cannot be read. Fields are set directly, bypassing the property setters. So Config2's
+    ''' clearing of Config3 or Config4 and the pairing of the two _Low flags are not applied, and
+    ''' the two flags can load with different values.
     ''' </summary>
     Public Function OpenConfig() As Boolean
         Dim den As Boolean = False
@@ -135,7 +135,7 @@ Public Class NewSpkrConfigBackup
 
             filestream = New System.IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
             ' Reads the whole file into one buffer. An empty file gives an empty array and a
-            ' single empty field after Split, and the first CInt then throws.
+            ' single empty field after Split, and the first CInt then throws into the Catch.
             ReDim bytedata(CInt(filestream.Length - 1))
 
             filestream.Read(bytedata, 0, CInt(filestream.Length))
@@ -164,9 +164,7 @@ Public Class NewSpkrConfigBackup
                 DataStr &= mConfig5Ceiling.ToString & vbTab
                 DataStr &= mConfigName.ToString & vbTab '8
                 ' Indexes must match the write order in SaveConfig. If the file has fewer than 11
-                ' fields, or a value does not convert, an exception leaves this method. The
-                ' Finally block catches nothing, and fields assigned before the failing one keep
-                ' their new values.
+                ' fields, or a value does not convert, a message is shown and False returned.
                 mConfig2 = CInt(Parsed(0))
                 mConfig3 = CInt(Parsed(1))
                 mConfig3Text = Parsed(2)
@@ -178,6 +176,9 @@ Public Class NewSpkrConfigBackup
                 mConfig5Width = CDbl(Parsed(8))
                 mConfig5Ceiling = CDbl(Parsed(9))
                 mConfigName = Parsed(10)
+            Catch ex As Exception
+                OpenConfig = False
+                MsgBox("Error opening configuration, please verify that the file is a saved configuration")
             Finally
 
             End Try
@@ -252,7 +253,7 @@ Public Class NewSpkrConfigBackup
                                 ' 2. A room smaller than half one speaker's area gives 0. Height
                                 ' is stored rounded to a whole number, and the multiplier is
                                 ' always 1 here; the catalogue's own multiplier is not copied.
-                                mSpeakerResults.AddSpeaker(CurSpeaker.Model, CurSpeaker.LowImp, CInt(CurSpeaker.CeilingHeight), CurSpeaker.Tap, CurSpeaker.dB, CInt(CurSpeaker.SqFt), CInt(RoomSqFt / CurSpeaker.SqFt), CInt(CurSpeaker.SubWooferRatio), 1)
+                                mSpeakerResults.AddSpeaker(CurSpeaker.Model, CurSpeaker.LowImp, CInt(CurSpeaker.CeilingHeight / If(Units = "metric", 0.305, 1)), CurSpeaker.Tap, CurSpeaker.dB, CInt(CurSpeaker.SqFt), CInt(RoomSqFt / CurSpeaker.SqFt), CInt(CurSpeaker.SubWooferRatio), 1)
 
                             End If
 
@@ -267,7 +268,7 @@ Public Class NewSpkrConfigBackup
 
                             If CurSpeaker.LowImp = False Then
 
-                                mSpeakerResults.AddSpeaker(CurSpeaker.Model, CurSpeaker.LowImp, CInt(CurSpeaker.CeilingHeight), CurSpeaker.Tap, CurSpeaker.dB, CInt(CurSpeaker.SqFt), CInt(RoomSqFt / CurSpeaker.SqFt), CInt(CurSpeaker.SubWooferRatio), 1)
+                                mSpeakerResults.AddSpeaker(CurSpeaker.Model, CurSpeaker.LowImp, CInt(CurSpeaker.CeilingHeight / If(Units = "metric", 0.305, 1)), CurSpeaker.Tap, CurSpeaker.dB, CInt(CurSpeaker.SqFt), CInt(RoomSqFt / CurSpeaker.SqFt), CInt(CurSpeaker.SubWooferRatio), 1)
 
                             End If
 
@@ -971,7 +972,11 @@ Public Class NewSpkrConfigBackup
 
             End Get
             Set(ByVal Value As Double)
-                ' The setter stores the value unconverted, as feet, whatever Units is.
+                ' In metric mode the value is in metres, as the getter returns it, and is stored
+                ' back in feet.
+                If Units = "metric" Then
+                    Value = Value / 0.305
+                End If
                 mCeilingHeight = Value
             End Set
         End Property
@@ -1172,10 +1177,9 @@ Public Class NewSpkrConfigBackup
         ''' <returns></returns>
         ''' <remarks></remarks>
         Public Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
-            ' The list is its own enumerator, and this does not reset the position. Callers must
-            ' call Reset before each For Each, and two loops over the same list at once share one
-            ' position.
-            Return Me
+            ' Each For Each gets its own position over the filled slots, so the list can be
+            ' walked again, or inside another loop over it, without Reset.
+            Return Linq.Enumerable.Take(mSpeakers, UpperBnd).GetEnumerator()
         End Function
 
     End Class 'ClsSpeakerModel

@@ -217,21 +217,21 @@ Public Class WizConfig6
             mNewSpeakerConfig.SelectedSpeakers.AddSpeaker(mSpkr1.Model, mSpkr1.SubWoofModel, _
             mSpkr1.SubWoofCalc, _
             mSpkr1.LowImp, _
-             mSpkr1.CeilingHeight, _
+             mSpkr1.CeilingHeight / If(Units = "metric", 0.305, 1), _
              mSpkr1.Tap, mSpkr1.dB, mSpkr1.SqFt, mSpkr1.TotalSpeakers, mSpkr1.SubWooferRatio, mSpkr1.SubWooferRationMultiplier, mSpkr1.SubWooferRatioLoud, mSpkr1.SubWooferRationMultiplierLoud, 0)
         End If
         If Not mSpkr2 Is Nothing Then
             mNewSpeakerConfig.SelectedSpeakers.AddSpeaker(mSpkr2.Model, mSpkr2.SubWoofModel, _
            mSpkr2.SubWoofCalc, _
            mSpkr2.LowImp, _
-            mSpkr2.CeilingHeight, _
+            mSpkr2.CeilingHeight / If(Units = "metric", 0.305, 1), _
             mSpkr2.Tap, mSpkr2.dB, mSpkr2.SqFt, mSpkr2.TotalSpeakers, mSpkr2.SubWooferRatio, mSpkr2.SubWooferRationMultiplier, mSpkr2.SubWooferRatioLoud, mSpkr2.SubWooferRationMultiplierLoud, 0)
         End If
         If Not mSpkr3 Is Nothing Then
             mNewSpeakerConfig.SelectedSpeakers.AddSpeaker(mSpkr3.Model, mSpkr3.SubWoofModel, _
             mSpkr3.SubWoofCalc, _
             mSpkr3.LowImp, _
-             mSpkr3.CeilingHeight, _
+             mSpkr3.CeilingHeight / If(Units = "metric", 0.305, 1), _
              mSpkr3.Tap, mSpkr3.dB, mSpkr3.SqFt, mSpkr3.TotalSpeakers, mSpkr3.SubWooferRatio, mSpkr3.SubWooferRationMultiplier, mSpkr3.SubWooferRatioLoud, mSpkr3.SubWooferRationMultiplierLoud, 0)
         End If
 

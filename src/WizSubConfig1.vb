@@ -22,11 +22,12 @@ Public Class WizSubConfig1
       Return ReviseSpkr
     End Get
     Set(ByVal Value As NewSpkrConfig.ClsSpeaker)
-      ' Load reads this value, so it must be set before the form is shown to take effect.
+      ' Load reads this value to select the speaker and fill its count. Once the form has loaded
+      ' its list, the speaker's item, built as model, space, tap, is selected here.
       ReviseSpkr = Value
-      For Each myItem As ListViewItem In cbSpeakers.Items
-        If myItem.Text = ReviseSpkr.Model Then
-          myItem.Selected = True
+      For Each myItem As String In cbSpeakers.Items
+        If myItem = ReviseSpkr.Model & " " & ReviseSpkr.Tap Then
+          cbSpeakers.SelectedItem = myItem
         End If
       Next
     End Set
@@ -176,12 +177,13 @@ Public Class WizSubConfig1
             myRTAForm.SpeakerCount = txtSpkrCount.Text
             myRTAForm.BuildReport()
             ' The report becomes an MDI child before it is shown, since Mono runs Load again when
-            ' a shown form is moved into the MDI parent. Any failure in these steps is swallowed,
-            ' which leaves this dialog open.
+            ' a shown form is moved into the MDI parent. A failure in these steps is shown, and
+            ' this dialog stays open.
             myRTAForm.MdiParent = MainForm
             myRTAForm.Show()
             Me.Close()
           Catch ex As Exception
+            MessageBox.Show("Error generating report: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
           Finally
           End Try
         End If

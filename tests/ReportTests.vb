@@ -92,6 +92,8 @@ Public Class ReportTests
         Selected.Reset()
         Selected.MoveNext()
         Dim First As NewSpkrConfig.ClsSpeaker = CType(Selected.Current, NewSpkrConfig.ClsSpeaker)
+        ' 3 meters is 9.84 feet: the speakers for 9 or 10 feet, read back in meters.
+        Assert.Contains(Math.Round(First.CeilingHeight, 3), {2.745, 3.05})
         ' 100 and 101 square feet are 3.05 and 3.07 meters apart, and both were 6 when rounded whole.
         First.SqFt = 100
         Dim At100 As Bitmap = Page(Report)
@@ -114,12 +116,22 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub SpeakerListReportRendersOnePageAgainAndAgain()
-        Dim Main As FrmMain = Ui.StartMain()
+    Public Sub SpeakerListReportRendersEverySpeakerOnItsPagesAgainAndAgain()
+        Dim Main As FrmMain = Ui.StartMain("metric")
         Main.MnuToolsSPL.PerformClick()
         Dim Report As FrmPrintSPL = Ui.Child(Of FrmPrintSPL)(Main)
-        Assert.Equal(1, Ui.Pages(Report.PrintPreviewControl1.Document).Length)
-        Assert.Equal(1, Ui.Pages(Report.PrintPreviewControl1.Document).Length)
+        Dim Document As PrintDocument = Report.PrintPreviewControl1.Document
+        ' Over 900 catalogue rows, a few to a page.
+        Dim Count As Integer = Ui.Pages(Document).Length
+        Assert.InRange(Count, 100, 200)
+        Assert.Equal(Count, Ui.Pages(Document).Length)
+        ' The metric spacing has two decimals: 100 and 101 square feet are 3.05 and 3.07 meters.
+        Dim Config As NewSpkrConfig = CType(GetType(FrmPrintSPL).GetField("mConfigObj", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Report), NewSpkrConfig)
+        Dim First As NewSpkrConfig.ClsSpeaker = Config.Speakers.Cast(Of NewSpkrConfig.ClsSpeaker)().First()
+        First.SqFt = 100
+        Dim At100 As Bitmap = Ui.FirstPage(Document)
+        First.SqFt = 101
+        Assert.False(Ui.SamePixels(At100, Ui.FirstPage(Document)), "the spacing did not change with the speaker's area")
         Report.MnuFileRevise.PerformClick()
         Assert.NotNull(Ui.Child(Of WizConfig6)(Main))
     End Sub
@@ -131,6 +143,10 @@ Public Class ReportTests
         Assert.True(Catalogue > 100)
         Assert.Equal(Catalogue, Config.GetAll().Count)
         Assert.Equal(Catalogue, Config.GetAll().Count)
+        ' A loop over a list sees all of it, after another loop and inside one.
+        Dim Speakers As Collections.IEnumerable = Config.Speakers
+        Assert.Equal(Catalogue, Speakers.Cast(Of Object)().Count())
+        Assert.Equal(2 * Catalogue, Speakers.Cast(Of Object)().Take(2).Sum(Function(s) Speakers.Cast(Of Object)().Count()))
     End Sub
 
     Private Function Page(ByVal Report As FrmPrintPreview) As Bitmap

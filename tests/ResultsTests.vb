@@ -66,6 +66,14 @@ Public Class ResultsTests
     End Sub
 
     <Fact>
+    Public Sub EachTapHasOneRowAtEveryFootOfItsRange()
+        For Each Tap As IGrouping(Of String, NewSpkrConfig.ClsSpeaker) In New NewSpkrConfig().Speakers.Cast(Of NewSpkrConfig.ClsSpeaker)().GroupBy(Function(s) s.Model & " " & s.Tap)
+            Dim Feet As List(Of Integer) = Tap.Select(Function(s) CInt(s.CeilingHeight)).ToList()
+            Assert.True(Enumerable.Range(Feet.First(), Feet.Count).SequenceEqual(Feet), Tap.Key & ": " & String.Join(" ", Feet))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub MetricRoomIsConvertedToFeet()
         Dim Feet As List(Of String) = Results(85, 1076, 9).Select(Function(s) s.Model & " " & s.Tap & " x" & s.TotalSpeakers).OrderBy(Function(t) t).ToList()
         Globals.Units = "metric"

@@ -25,7 +25,7 @@ Public Class SubwooferTests
     <Fact>
     Public Sub CalculatorGivesTheSubwooferCountsAtLeastOneAndRefusesAWrongCount()
         Dim Main As FrmMain = Ui.StartMain()
-        Dim Listed, Model, Extended, Superior, FewExtended, FewSuperior As String
+        Dim Listed, Model, Extended, Superior, FewExtended, FewSuperior, ManyExtended, ManySuperior, Chosen As String
         Dim Cut As New List(Of String)
         Dim Messages As List(Of String) = WithCalculator(Main, Sub(Calc)
                                                                    Cut.AddRange(Ui.CutButtons(Calc))
@@ -37,12 +37,19 @@ Public Class SubwooferTests
                                                                    Model = Calc.lblModel.Text
                                                                    Extended = Calc.txtNumSubWoofers.Text
                                                                    Superior = Calc.txtNumSubWoofersBass.Text
-                                                                   ' 8124 at its 3W tap: 37 per 100 speakers, and 3 per 4.
+                                                                   ' 8124 at its 3W tap: 3 per 8 speakers, and 3 per 4.
                                                                    Calc.cbSpeakers.SelectedIndex = 2
                                                                    Calc.txtSpkrCount.Text = "1"
                                                                    Calc.BtnGenerate.PerformClick()
                                                                    FewExtended = Calc.txtNumSubWoofers.Text
                                                                    FewSuperior = Calc.txtNumSubWoofersBass.Text
+                                                                   Calc.txtSpkrCount.Text = "20"
+                                                                   Calc.BtnGenerate.PerformClick()
+                                                                   ManyExtended = Calc.txtNumSubWoofers.Text
+                                                                   ManySuperior = Calc.txtNumSubWoofersBass.Text
+                                                                   ' A speaker handed over once the list is filled is selected.
+                                                                   Calc.UseThisSpeaker = New NewSpkrConfig().Speakers.Cast(Of NewSpkrConfig.ClsSpeaker)().First()
+                                                                   Chosen = CStr(Calc.cbSpeakers.SelectedItem)
                                                                    Calc.txtSpkrCount.Text = "twelve"
                                                                    Calc.BtnGenerate.PerformClick()
                                                                    Calc.BtnNext.PerformClick()
@@ -53,6 +60,9 @@ Public Class SubwooferTests
         Assert.Equal("12", Superior)
         Assert.Equal("1", FewExtended)
         Assert.Equal("1", FewSuperior)
+        Assert.Equal("8", ManyExtended)
+        Assert.Equal("15", ManySuperior)
+        Assert.Equal(Listed, Chosen)
         Assert.Equal({"Error: Number of speakers must be enetered and must be numeric"}, Messages)
         Assert.Empty(Cut)
     End Sub

@@ -105,6 +105,17 @@ Public Class WizardTests
         Assert.Equal("90 dB", Opened.lblDesiredSound.Text)
         Assert.Equal("Sq Ft 750 X Height 12 feet", Opened.lblRoomDim.Text)
         Assert.Equal(Saved.lblSpeaker1.Text, Opened.lblSpeaker1.Text)
+
+        ' An empty file is refused with a message, and no Step 5 opens.
+        Opened.BtnCancel.PerformClick()
+        Dim Empty As String = IO.Path.Combine(Folder, "Empty.csc")
+        IO.File.WriteAllText(Empty, "")
+        Dim Shown As List(Of String) = Ui.Answering(Sub() Main.MnuFileOpen.PerformClick(),
+                                                    Sub(Dialog)
+                                                        If Ui.AllControls(Dialog).OfType(Of ComboBox)().Any() Then Ui.ChooseFile(Dialog, Empty) Else Dialog.Close()
+                                                    End Sub)
+        Assert.EndsWith("Error opening configuration, please verify that the file is a saved configuration", Shown.Last())
+        Assert.Empty(Main.MdiChildren)
     End Sub
 
 End Class
