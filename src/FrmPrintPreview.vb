@@ -248,7 +248,7 @@ Public Class FrmPrintPreview
         ' trackbar, so the preview opens at 100% and not at the 0.75 set just above.
         txtZoom.Text = 100
     End Sub
-    Private Sub MenuItem200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuZm200.Click
+    Private Sub MnuZm200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuZm200.Click
         PrintPreviewControl1.Zoom = 2.0
         ' Writing the text also moves the trackbar through txtZoom_TextChanged, which sets the
         ' same zoom again.
@@ -269,12 +269,12 @@ Public Class FrmPrintPreview
         PrintPreviewControl1.Height = Me.Height - 100
     End Sub
 
-    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFileRevise.Click
+    Private Sub MnuFileRevise_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFileRevise.Click
         'Revise Design
         ShowWizardScreens(mConfigObj, True, False, False, Nothing)
     End Sub
 
-    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFilePrint.Click
+    Private Sub MnuFilePrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFilePrint.Click
         'print document
         Try
             ' This local dialog shadows the designer's PrintDialog1. Printing the preview's
@@ -300,7 +300,7 @@ Public Class FrmPrintPreview
         End If
     End Sub
 
-    Private Sub MenuItem5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFileSave.Click
+    Private Sub MnuFileSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFileSave.Click
         mConfigObj.SaveConfig()
     End Sub
 

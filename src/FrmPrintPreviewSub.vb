@@ -203,7 +203,7 @@ Public Class FrmPrintPreviewSub
     ''' m_PrintDocument, so BuildReport or PrintBitmap must run before the form loads or no report
     ''' is previewed.
     ''' </summary>
-    Private Sub FrmPrintPreview_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmPrintPreviewSub_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Initialize the printing document
         PrintPreviewControl1.Document = New PrintDocument
         ' Tell the PrintPreviewDialog what document
@@ -218,7 +218,7 @@ Public Class FrmPrintPreviewSub
     ''' <summary>
     ''' Zoom
     ''' </summary>
-    Private Sub MenuItem200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuZm200.Click
+    Private Sub MnuZm200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuZm200.Click
         ' Writing txtZoom.Text also moves TrackBar1 and reapplies the same zoom through
         ' txtZoom_TextChanged; the other zoom menu items rely on this too.
         PrintPreviewControl1.Zoom = 200 / 100
@@ -233,7 +233,7 @@ Public Class FrmPrintPreviewSub
         txtZoom.Text = 75
     End Sub
 
-    Private Sub FrmPrintPreview_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub FrmPrintPreviewSub_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         ' Keeps the preview 50 narrower and 100 shorter than the form's outer size.
         PrintPreviewControl1.Width = Me.Width - 50
         PrintPreviewControl1.Height = Me.Height - 100
@@ -243,7 +243,7 @@ Public Class FrmPrintPreviewSub
         ShowWizardScreens(Me.mConfigObj, True, False, False, Nothing)
     End Sub
 
-    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFilePrint.Click
+    Private Sub MnuFilePrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFilePrint.Click
         ' Add PrintAll and fix missing printer with message box.
         Try
             Dim mPrintDialog As New PrintDialog

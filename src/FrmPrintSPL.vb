@@ -205,7 +205,7 @@ Public Class FrmPrintSPL
         mNextSpeaker = 0
 
     End Sub
-    Private Sub FrmPrintPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmPrintSPL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.PrintPreviewControl1.Document = New Printing.PrintDocument
 
@@ -219,7 +219,7 @@ Public Class FrmPrintSPL
 
     End Sub
 
-    Private Sub MenuItem200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuZm200.Click
+    Private Sub MnuZm200_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuZm200.Click
         Me.PrintPreviewControl1.Zoom = 2.0
         ' Writing the text also runs txtZoom_TextChanged, which syncs the trackbar and reapplies
         ' the zoom.
@@ -236,7 +236,7 @@ Public Class FrmPrintSPL
         Me.txtZoom.Text = 75
     End Sub
 
-    Private Sub FrmPrintPreview_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub FrmPrintSPL_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         ' Keeps a 50 pixel horizontal and 100 pixel vertical margin around the preview as the form
         ' resizes.
         Me.PrintPreviewControl1.Width = Me.Width - 50
@@ -244,11 +244,11 @@ Public Class FrmPrintSPL
 
     End Sub
 
-    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFileRevise.Click
+    Private Sub MnuFileRevise_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFileRevise.Click
         ShowWizardScreens(mConfigObj, True, False, False, Nothing)
     End Sub
 
-    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFilePrint.Click
+    Private Sub MnuFilePrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFilePrint.Click
         Dim PrintIt As DialogResult
 
         Try
@@ -279,7 +279,7 @@ Public Class FrmPrintSPL
         End If
     End Sub
 
-    Private Sub MenuItem5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFileSave.Click
+    Private Sub MnuFileSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFileSave.Click
         Me.mConfigObj.SaveConfig()
     End Sub
 

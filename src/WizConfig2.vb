@@ -70,7 +70,7 @@ Public Class WizConfig2
         CheckLowOnly.Checked = Value
     End Function
 
-    Private Sub WizWelcome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub WizConfig2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 

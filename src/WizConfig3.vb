@@ -132,7 +132,7 @@ Public Class WizConfig3
         End If
     End Function
 
-    Private Sub WizWelcome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub WizConfig3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' NewSpeakerConfig must be set before the form is shown, or this line throws.
         Text = Text & " Project: " & mNewSpeakerConfig.ConfigName
     End Sub

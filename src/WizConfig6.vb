@@ -42,7 +42,7 @@ Public Class WizConfig6
     ''' NewSpeakerConfig must be set before the form is shown; if it is Nothing, the first line of
     ''' this handler throws.
     ''' </summary>
-    Private Sub WizWelcome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub WizConfig6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Config2 selects the use: 0 is music, 1 is paging, 2 is both. Any other value leaves the
         ' use and sound labels empty.

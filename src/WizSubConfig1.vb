@@ -33,7 +33,7 @@ Public Class WizSubConfig1
     End Set
   End Property
 
-  Private Sub WizWelcome_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+  Private Sub WizSubConfig1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Dim myConfig As New NewSpkrConfig
     Dim mySpeakers As NewSpkrConfig.ClsSpeakerModel = myConfig.Speakers
     Dim mySpkr As NewSpkrConfig.ClsSpeaker
