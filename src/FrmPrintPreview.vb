@@ -132,27 +132,27 @@ Public Class FrmPrintPreview
 
         ' The level shown is the larger of the two numeric values, and a non-numeric value counts
         ' as 0. For example, "85" and "" give 85dB.
-        Dim n1 As Integer = 0
-        Dim n2 As Integer = 0
-        Dim Nfinal As Integer = 0
+        Dim Spl3 As Integer = 0
+        Dim Spl4 As Integer = 0
+        Dim Spl As Integer = 0
         If IsNumeric(mConfigObj.Config3) Then
-            n1 = mConfigObj.Config3
+            Spl3 = mConfigObj.Config3
         End If
         If IsNumeric(mConfigObj.Config4) Then
-            n2 = mConfigObj.Config4
+            Spl4 = mConfigObj.Config4
         End If
-        If n1 > n2 Then
-            Nfinal = n1
+        If Spl3 > Spl4 Then
+            Spl = Spl3
         End If
-        If n1 < n2 Then
-            Nfinal = n2
+        If Spl3 < Spl4 Then
+            Spl = Spl4
         End If
-        If n1 = n2 Then
-            Nfinal = n1
+        If Spl3 = Spl4 Then
+            Spl = Spl3
         End If
         textHeight = e.Graphics.MeasureString("Recommended Minimum Sound Level (dB): ", FontBold)
         e.Graphics.DrawString("Recommended Minimum Sound Level (dB): ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
-        e.Graphics.DrawString(Nfinal & "dB", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+        e.Graphics.DrawString(Spl & "dB", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
         YCoord += textHeight.Height + WidthBetween
 
         textHeight = e.Graphics.MeasureString("Room Dimensions: ", FontBold)
@@ -180,25 +180,25 @@ Public Class FrmPrintPreview
 
         mConfigObj.SelectedSpeakers.Reset()
         Dim SpeakerCount As Integer = 0
-        Dim NewSpkrA As NewSpkrConfig.ClsSpeaker
-        Dim NewSpkrC As String
+        Dim SelectedSpeaker As NewSpkrConfig.ClsSpeaker
+        Dim SpacingText As String
         Dim CalcSub As Object
         Dim CalcSubSuper As Object
-        For Each NewSpkrA In mConfigObj.SelectedSpeakers
+        For Each SelectedSpeaker In mConfigObj.SelectedSpeakers
             SpeakerCount += 1
             e.Graphics.DrawLine(New Pen(Color.Black), XCoord, YCoord, XCoord + 600, YCoord)
             YCoord += WidthBetween
             textHeight = e.Graphics.MeasureString("Selected Speaker #" & SpeakerCount.ToString & ": ", FontBold)
             e.Graphics.DrawString("Selected Speaker #" & SpeakerCount.ToString & ": ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
-            e.Graphics.DrawString(NewSpkrA.Model, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+            e.Graphics.DrawString(SelectedSpeaker.Model, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
             YCoord += textHeight.Height + WidthBetween
             textHeight = e.Graphics.MeasureString("Tap Settings: ", FontBold)
             e.Graphics.DrawString("Tap Settings: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
-            e.Graphics.DrawString(NewSpkrA.Tap, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+            e.Graphics.DrawString(SelectedSpeaker.Tap, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
             YCoord += textHeight.Height + WidthBetween
             textHeight = e.Graphics.MeasureString("Qty Required: ", FontBold)
             e.Graphics.DrawString("Qty Required: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
-            e.Graphics.DrawString(NewSpkrA.TotalSpeakers, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+            e.Graphics.DrawString(SelectedSpeaker.TotalSpeakers, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
             YCoord += textHeight.Height + WidthBetween
 
 
@@ -206,31 +206,31 @@ Public Class FrmPrintPreview
             If Units = "metric" Then
                 ' The spacing is the square root of SqFt in feet, times 0.305 for meters, to 2
                 ' decimals as on Step 5. For SqFt 100 this gives 3.05 metric, or 10 otherwise.
-                NewSpkrC = Math.Round(Math.Sqrt(NewSpkrA.SqFt) * 0.305, 2)
+                SpacingText = Math.Round(Math.Sqrt(SelectedSpeaker.SqFt) * 0.305, 2)
             Else
-                NewSpkrC = Math.Round(Math.Sqrt(NewSpkrA.SqFt), 2)
+                SpacingText = Math.Round(Math.Sqrt(SelectedSpeaker.SqFt), 2)
             End If
             textHeight = e.Graphics.MeasureString("Spacing Distance: ", FontBold)
             e.Graphics.DrawString("Spacing Distance: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
-            e.Graphics.DrawString(NewSpkrC & " (" & UnitName & ")", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+            e.Graphics.DrawString(SpacingText & " (" & UnitName & ")", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
             YCoord += textHeight.Height + WidthBetween
             textHeight = e.Graphics.MeasureString("Continuous SPL Capability (dB): ", FontBold)
             e.Graphics.DrawString("Continuous SPL Capability (dB): ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
-            e.Graphics.DrawString(NewSpkrA.dB & "dB", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+            e.Graphics.DrawString(SelectedSpeaker.dB & "dB", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
             YCoord += textHeight.Height + WidthBetween
             If mCalcSubWoofers = True Then
                 textHeight = e.Graphics.MeasureString("Extended Bass SubWoofers: ", FontBold)
                 e.Graphics.DrawString("Extended Bass SubWoofers: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
                 ' Math.Round rounds halves to even, so 20 speakers with multiplier 1 and ratio 8
                 ' give 2.5, which prints as 2. 12 speakers give 1.5, which prints as 2.
-                CalcSub = (NewSpkrA.TotalSpeakers * NewSpkrA.SubWooferRationMultiplier) / NewSpkrA.SubWooferRatio
+                CalcSub = (SelectedSpeaker.TotalSpeakers * SelectedSpeaker.SubWooferRationMultiplier) / SelectedSpeaker.SubWooferRatio
                 e.Graphics.DrawString(Math.Round(CalcSub), Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
                 YCoord += textHeight.Height + WidthBetween
             End If
             If mCalcSubWoofersSuper = True Then
                 textHeight = e.Graphics.MeasureString("Superior Bass SubWoofers: ", FontBold)
                 e.Graphics.DrawString("Superior Bass SubWoofers: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
-                CalcSubSuper = (NewSpkrA.TotalSpeakers * NewSpkrA.SubWooferRationMultiplierLoud) / NewSpkrA.SubWooferRatioLoud
+                CalcSubSuper = (SelectedSpeaker.TotalSpeakers * SelectedSpeaker.SubWooferRationMultiplierLoud) / SelectedSpeaker.SubWooferRatioLoud
                 e.Graphics.DrawString(Math.Round(CalcSubSuper), Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
                 YCoord += textHeight.Height + WidthBetween
             End If

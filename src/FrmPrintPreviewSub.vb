@@ -79,121 +79,121 @@ Public Class FrmPrintPreviewSub
 #End Region
 
     ''' <summary>
-    ''' Draws the whole report on one page. Labels sit at x = TextLeft and values at x = TextTop,
+    ''' Draws the whole report on one page. Labels sit at x = TextLeft and values at x = ValueLeft,
     ''' and NextTop moves down one row after each line. Runs each time the preview renders and again
     ''' when printing.
     ''' </summary>
     Private Sub m_PrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles m_PrintDocument.PrintPage
-        Dim LabelBoldFont As Font = New Font("Arial", 12)
-        Dim LabelBoldFont2 As Font = New Font("Arial", 12, FontStyle.Bold)
+        Dim printFont As Font = New Font("Arial", 12)
+        Dim headerFont As Font = New Font("Arial", 12, FontStyle.Bold)
         ' Used for letter heads
-        Dim MyFontS As Font = New Font("Arial", 9, FontStyle.Italic)
-        Dim MyFontS7 As Font = New Font("Arial", 7, FontStyle.Italic)
+        Dim subHeaderFont As Font = New Font("Arial", 9, FontStyle.Italic)
+        Dim smallSubHeaderFont As Font = New Font("Arial", 7, FontStyle.Italic)
 
-        Dim StringFormat As New StringFormat
-        Dim StringFormat2 As New StringFormat
+        Dim LeftFormat As New StringFormat
+        Dim CenterFormat As New StringFormat
 
-        Dim TextHScale As New StringFormat
+        Dim VerticalFormat As New StringFormat
         Dim NextTop As Integer
         Dim LineHeightAdd As Integer
-        Dim Iln As Integer
+        Dim LineGap As Integer
         Dim textSize As SizeF
-        Dim TextTop As Integer
+        Dim ValueLeft As Integer
         Dim TextLeft As Integer
 
         ' Set variables
         TextLeft = 90 '90 Approximate text print top left
-        TextTop = 400 '400 Approximate text print top right, individual entries
+        ValueLeft = 400 '400 Approximate text print top right, individual entries
         NextTop = 50
-        Iln = 3
+        LineGap = 3
         'with out text entries
         LineHeightAdd = 13
         ' Graphics line height push for text entry.
         '_______________________________________________________________
 
         ' Text formatting
-        StringFormat.LineAlignment = StringAlignment.Near
-        StringFormat.Alignment = StringAlignment.Near
-        StringFormat2.LineAlignment = StringAlignment.Center
-        StringFormat2.Alignment = StringAlignment.Center
-        TextHScale.FormatFlags = StringFormatFlags.DirectionVertical
+        LeftFormat.LineAlignment = StringAlignment.Near
+        LeftFormat.Alignment = StringAlignment.Near
+        CenterFormat.LineAlignment = StringAlignment.Center
+        CenterFormat.Alignment = StringAlignment.Center
+        VerticalFormat.FormatFlags = StringFormatFlags.DirectionVertical
         ' Site Date
         e.Graphics.DrawImage(PictureBox1.Image, 30, 15, 50, 51)
         ' Report data
 
         ' DRADETIA Product title
         e.Graphics.DrawString("DRADETIA Professional Ceiling Speaker Configurator", _
-                LabelBoldFont2, New SolidBrush(Color.Black), 250, 10, StringFormat)
+                headerFont, New SolidBrush(Color.Black), 250, 10, LeftFormat)
         ' Report title
-        textSize = e.Graphics.MeasureString("Subwoofer Calculator Results", LabelBoldFont2)
+        textSize = e.Graphics.MeasureString("Subwoofer Calculator Results", headerFont)
         e.Graphics.DrawString("Subwoofer Calculator Results", _
-                LabelBoldFont2, New SolidBrush(Color.Black), TextLeft, NextTop, StringFormat)
+                headerFont, New SolidBrush(Color.Black), TextLeft, NextTop, LeftFormat)
         ' NextTop is an Integer, so the measured height is rounded when added. Example: a height
-        ' of 18.6 plus Iln 3 moves the next row down 22.
-        NextTop = NextTop + textSize.Height + Iln
+        ' of 18.6 plus LineGap 3 moves the next row down 22.
+        NextTop = NextTop + textSize.Height + LineGap
         ' Print date line
-        textSize = e.Graphics.MeasureString("Print Date: ", LabelBoldFont2)
+        textSize = e.Graphics.MeasureString("Print Date: ", headerFont)
         e.Graphics.DrawString("Print Date: ", _
-                LabelBoldFont2, New SolidBrush(Color.Black), TextLeft, NextTop, StringFormat)
-        e.Graphics.DrawString(FormatDateTime(Now, DateFormat.LongDate), LabelBoldFont, New SolidBrush(Color.Black), TextTop, NextTop, StringFormat)
-        NextTop = NextTop + textSize.Height + Iln
+                headerFont, New SolidBrush(Color.Black), TextLeft, NextTop, LeftFormat)
+        e.Graphics.DrawString(FormatDateTime(Now, DateFormat.LongDate), printFont, New SolidBrush(Color.Black), ValueLeft, NextTop, LeftFormat)
+        NextTop = NextTop + textSize.Height + LineGap
 
         ' Print speaker line
-        textSize = e.Graphics.MeasureString("Speaker Model: ", LabelBoldFont2)
+        textSize = e.Graphics.MeasureString("Speaker Model: ", headerFont)
         e.Graphics.DrawString("Speaker Model: ", _
-                LabelBoldFont2, New SolidBrush(Color.Black), TextLeft, NextTop, StringFormat)
+                headerFont, New SolidBrush(Color.Black), TextLeft, NextTop, LeftFormat)
         ' mUseThisSpeaker must be set through UseThisSpeaker before the preview renders; this is
         ' the first line that reads it.
-        e.Graphics.DrawString(mUseThisSpeaker.Model + " " + mUseThisSpeaker.Tap, LabelBoldFont, New SolidBrush(Color.Black), TextTop, NextTop, StringFormat)
-        NextTop = NextTop + textSize.Height + Iln
+        e.Graphics.DrawString(mUseThisSpeaker.Model + " " + mUseThisSpeaker.Tap, printFont, New SolidBrush(Color.Black), ValueLeft, NextTop, LeftFormat)
+        NextTop = NextTop + textSize.Height + LineGap
 
-        Dim testVal As Object
-        Dim testVal2 As Object
-        Dim TestVal3 As Integer
-        Dim testval4 As Integer
+        Dim rawSubwoofRequirement As Object
+        Dim rawSubwoofRequirement_loud As Object
+        Dim NumSubWoofers As Integer
+        Dim NumSubWoofersBass As Integer
 
         ' Print speaker count
 
-        testVal = (mSpeakerCount * mUseThisSpeaker.SubWooferRationMultiplier) / mUseThisSpeaker.SubWooferRatio
+        rawSubwoofRequirement = (mSpeakerCount * mUseThisSpeaker.SubWooferRationMultiplier) / mUseThisSpeaker.SubWooferRatio
         ' Subwoofers needed = speakers × multiplier / ratio, rounded with Math.Round, which rounds
         ' halves to the even number. Example: 10 speakers, multiplier 1, ratio 4 gives 2.5, which
         ' rounds to 2, not 3.
-        TestVal3 = System.Math.Round(testVal)
+        NumSubWoofers = System.Math.Round(rawSubwoofRequirement)
         ' At least one subwoofer is always reported, even for zero speakers or a result below 0.5.
-        If (TestVal3 < 1) Then TestVal3 = 1
-        testVal2 = (mSpeakerCount * mUseThisSpeaker.SubWooferRationMultiplierLoud) / mUseThisSpeaker.SubWooferRatioLoud
+        If (NumSubWoofers < 1) Then NumSubWoofers = 1
+        rawSubwoofRequirement_loud = (mSpeakerCount * mUseThisSpeaker.SubWooferRationMultiplierLoud) / mUseThisSpeaker.SubWooferRatioLoud
         ' Same formula with the Loud multiplier and ratio; this count goes on the Superior
-        ' Extended Bass line, while TestVal3 goes on the Extended Bass line.
-        testval4 = System.Math.Round(testVal2)
-        If (testval4 < 1) Then testval4 = 1
+        ' Extended Bass line, while NumSubWoofers goes on the Extended Bass line.
+        NumSubWoofersBass = System.Math.Round(rawSubwoofRequirement_loud)
+        If (NumSubWoofersBass < 1) Then NumSubWoofersBass = 1
 
-        textSize = e.Graphics.MeasureString("Speaker Count: ", LabelBoldFont2)
+        textSize = e.Graphics.MeasureString("Speaker Count: ", headerFont)
         e.Graphics.DrawString("Speaker Count: ", _
-                LabelBoldFont2, New SolidBrush(Color.Black), TextLeft, NextTop, StringFormat)
-        e.Graphics.DrawString(mSpeakerCount, LabelBoldFont, New SolidBrush(Color.Black), TextTop, NextTop, StringFormat)
-        NextTop = NextTop + textSize.Height + Iln
+                headerFont, New SolidBrush(Color.Black), TextLeft, NextTop, LeftFormat)
+        e.Graphics.DrawString(mSpeakerCount, printFont, New SolidBrush(Color.Black), ValueLeft, NextTop, LeftFormat)
+        NextTop = NextTop + textSize.Height + LineGap
 
         ' Print subwoofer model
-        textSize = e.Graphics.MeasureString("Subwoofer Model: ", LabelBoldFont2)
+        textSize = e.Graphics.MeasureString("Subwoofer Model: ", headerFont)
         e.Graphics.DrawString("Subwoofer Model: ", _
-                LabelBoldFont2, New SolidBrush(Color.Black), TextLeft, NextTop, StringFormat)
-        e.Graphics.DrawString(mUseThisSpeaker.SubWoofModel, LabelBoldFont, New SolidBrush(Color.Black), TextTop, NextTop, StringFormat)
-        ' LineHeightAdd replaces Iln from here on, so the two subwoofer count lines get 13 of
+                headerFont, New SolidBrush(Color.Black), TextLeft, NextTop, LeftFormat)
+        e.Graphics.DrawString(mUseThisSpeaker.SubWoofModel, printFont, New SolidBrush(Color.Black), ValueLeft, NextTop, LeftFormat)
+        ' LineHeightAdd replaces LineGap from here on, so the two subwoofer count lines get 13 of
         ' spacing instead of 3.
         NextTop = NextTop + textSize.Height + LineHeightAdd
 
         ' Print Superior Extended Bass Subwoofers line
-        textSize = e.Graphics.MeasureString("Superior Extended Bass Subwoofers: ", LabelBoldFont2)
+        textSize = e.Graphics.MeasureString("Superior Extended Bass Subwoofers: ", headerFont)
         e.Graphics.DrawString("Superior Extended Bass Subwoofers: ", _
-                LabelBoldFont2, New SolidBrush(Color.Black), TextLeft, NextTop, StringFormat)
-        e.Graphics.DrawString(testval4, LabelBoldFont, New SolidBrush(Color.Black), TextTop, NextTop, StringFormat)
+                headerFont, New SolidBrush(Color.Black), TextLeft, NextTop, LeftFormat)
+        e.Graphics.DrawString(NumSubWoofersBass, printFont, New SolidBrush(Color.Black), ValueLeft, NextTop, LeftFormat)
         NextTop = NextTop + textSize.Height + LineHeightAdd
 
         ' Print NON BASS EXTENDED Subwoofers line
-        textSize = e.Graphics.MeasureString("Extended Bass Subwoofers: ", LabelBoldFont2)
+        textSize = e.Graphics.MeasureString("Extended Bass Subwoofers: ", headerFont)
         e.Graphics.DrawString("Extended Bass Subwoofers: ", _
-                LabelBoldFont2, New SolidBrush(Color.Black), TextLeft, NextTop, StringFormat)
-        e.Graphics.DrawString(TestVal3, LabelBoldFont, New SolidBrush(Color.Black), TextTop, NextTop, StringFormat)
+                headerFont, New SolidBrush(Color.Black), TextLeft, NextTop, LeftFormat)
+        e.Graphics.DrawString(NumSubWoofers, printFont, New SolidBrush(Color.Black), ValueLeft, NextTop, LeftFormat)
         NextTop = NextTop + textSize.Height + LineHeightAdd
 
     End Sub

@@ -67,18 +67,19 @@ Public Class FrmPrintSPL
         Dim printFont As New Font("Arial", 12)
         Dim subHeaderFont As New Font("Arial", 9, FontStyle.Italic)
         Dim headerFont As New Font("Arial", 12, FontStyle.Bold)
-        Dim LeftColumnString As String
+        Dim SpacingText As String
 
         Dim LeftFormat As New StringFormat
         Dim CenterFormat As New StringFormat
         Dim VerticalFormat As New StringFormat
-        Dim Size As New SizeF(0, 0)
+        Dim textSize As New SizeF(0, 0)
 
-        ' Y is the left x position for the labels, XL is the x position of the value column, and
-        ' YL is the running vertical position, which starts at 50 and grows down the page.
-        Dim Y As Integer = 90
-        Dim XL As Integer = 300
-        Dim YL As Integer = 50
+        ' XCoord is the left x position for the labels, XCoord2 is the x position of the value
+        ' column, and YCoord is the running vertical position, which starts at 50 and grows down
+        ' the page.
+        Dim XCoord As Integer = 90
+        Dim XCoord2 As Integer = 300
+        Dim YCoord As Integer = 50
         Dim PadValue As Integer = 5
 
 
@@ -101,21 +102,21 @@ Public Class FrmPrintSPL
                                  New SolidBrush(Color.Black), 250, 10, LeftFormat)
 
         'print project info
-        Size = e.Graphics.MeasureString("Project Name: ", headerFont)
+        textSize = e.Graphics.MeasureString("Project Name: ", headerFont)
         e.Graphics.DrawString("Project Name: ", headerFont, _
-                                New SolidBrush(Color.Black), Y, YL, LeftFormat)
+                                New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
         e.Graphics.DrawString(Me.mConfigObj.ConfigName, printFont, _
-                                      New SolidBrush(Color.Black), XL, YL, LeftFormat)
+                                      New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
 
-        ' YL is an Integer, so adding the Single height rounds the result. For example, 50 + 18.6
+        ' YCoord is an Integer, so adding the Single height rounds the result. For example, 50 + 18.6
         ' + 5 = 73.6 is stored as 74.
-        YL = YL + Size.Height + PadValue
-        Size = e.Graphics.MeasureString("Print Date: ", headerFont)
+        YCoord = YCoord + textSize.Height + PadValue
+        textSize = e.Graphics.MeasureString("Print Date: ", headerFont)
         e.Graphics.DrawString("Print Date: ", headerFont, _
-                                 New SolidBrush(Color.Black), Y, YL, LeftFormat)
+                                 New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
         e.Graphics.DrawString(FormatDateTime(Now, DateFormat.LongDate), printFont, _
-                                      New SolidBrush(Color.Black), XL, YL, LeftFormat)
-        YL = YL + Size.Height + PadValue
+                                      New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+        YCoord = YCoord + textSize.Height + PadValue
 
         'add each speaker to print doc with tap and spacing
         Dim ModList As NewSpkrConfig.ClsSpeakerModel
@@ -127,37 +128,37 @@ Public Class FrmPrintSPL
             ' The numbering shown on the page starts at 1.
             i += 1
             If i <= mNextSpeaker Then Continue For
-            If YL + PadValue + 6 * (Size.Height + PadValue) > e.MarginBounds.Bottom Then
+            If YCoord + PadValue + 6 * (textSize.Height + PadValue) > e.MarginBounds.Bottom Then
                 mNextSpeaker = i - 1
                 e.HasMorePages = True
                 Exit Sub
             End If
-            e.Graphics.DrawLine(New Pen(Color.Black), Y, YL, Y + 600, YL)
-            YL += PadValue
-            Size = e.Graphics.MeasureString("Selected Speaker #" & i.ToString & ": ", headerFont)
+            e.Graphics.DrawLine(New Pen(Color.Black), XCoord, YCoord, XCoord + 600, YCoord)
+            YCoord += PadValue
+            textSize = e.Graphics.MeasureString("Selected Speaker #" & i.ToString & ": ", headerFont)
             e.Graphics.DrawString("Selected Speaker #" & i.ToString & ": ", headerFont, _
-                                         New SolidBrush(Color.Black), Y, YL, LeftFormat)
+                                         New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
             e.Graphics.DrawString(Item.Model, printFont, _
-                                          New SolidBrush(Color.Black), XL, YL, LeftFormat)
+                                          New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
 
-            YL = YL + Size.Height + PadValue
+            YCoord = YCoord + textSize.Height + PadValue
 
-            Size = e.Graphics.MeasureString("Tap Settings: ", headerFont)
+            textSize = e.Graphics.MeasureString("Tap Settings: ", headerFont)
             e.Graphics.DrawString("Tap Settings: ", headerFont, _
-                                       New SolidBrush(Color.Black), Y + 50, YL, LeftFormat)
+                                       New SolidBrush(Color.Black), XCoord + 50, YCoord, LeftFormat)
             e.Graphics.DrawString(Item.Tap, printFont, _
-                                          New SolidBrush(Color.Black), XL, YL, LeftFormat)
+                                          New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
 
-            YL = YL + Size.Height + PadValue
+            YCoord = YCoord + textSize.Height + PadValue
 
 
-            Size = e.Graphics.MeasureString("Qty Required: ", headerFont)
+            textSize = e.Graphics.MeasureString("Qty Required: ", headerFont)
             e.Graphics.DrawString("Qty Required: ", headerFont, _
-                                      New SolidBrush(Color.Black), Y + 50, YL, LeftFormat)
+                                      New SolidBrush(Color.Black), XCoord + 50, YCoord, LeftFormat)
             e.Graphics.DrawString(CStr(Item.TotalSpeakers), printFont, _
-                                          New SolidBrush(Color.Black), XL, YL, LeftFormat)
+                                          New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
 
-            YL = YL + Size.Height + PadValue
+            YCoord = YCoord + textSize.Height + PadValue
 
 
             If Units = "metric" Then
@@ -165,40 +166,39 @@ Public Class FrmPrintSPL
                 ' decimals as on Step 5. For example, with SqFt = 100 the metric branch gives
                 ' 3.05 and the other branch gives 10. Any value other than "metric" takes the
                 ' second branch.
-                LeftColumnString = Math.Round(Math.Sqrt(Item.SqFt) * 0.305, 2)
+                SpacingText = Math.Round(Math.Sqrt(Item.SqFt) * 0.305, 2)
             Else
-                LeftColumnString = Math.Round(Math.Sqrt(Item.SqFt), 2)
+                SpacingText = Math.Round(Math.Sqrt(Item.SqFt), 2)
             End If
 
 
-            Size = e.Graphics.MeasureString("Spacing Distance: ", headerFont)
+            textSize = e.Graphics.MeasureString("Spacing Distance: ", headerFont)
             e.Graphics.DrawString("Spacing Distance: ", headerFont, _
-                                               New SolidBrush(Color.Black), Y + 50, YL, LeftFormat)
-            e.Graphics.DrawString(LeftColumnString & "(" & UnitName & ")", printFont, _
-                                                                                   New SolidBrush(Color.Black), XL, YL, LeftFormat)
+                                               New SolidBrush(Color.Black), XCoord + 50, YCoord, LeftFormat)
+            e.Graphics.DrawString(SpacingText & "(" & UnitName & ")", printFont, _
+                                                                                   New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
 
-            YL = YL + Size.Height + PadValue
+            YCoord = YCoord + textSize.Height + PadValue
 
 
-            Size = e.Graphics.MeasureString("SPL Capability: ", headerFont)
+            textSize = e.Graphics.MeasureString("SPL Capability: ", headerFont)
             e.Graphics.DrawString("SPL Capability: ", headerFont, _
-                                     New SolidBrush(Color.Black), Y + 50, YL, LeftFormat)
+                                     New SolidBrush(Color.Black), XCoord + 50, YCoord, LeftFormat)
             e.Graphics.DrawString(CStr(Item.dB), printFont, _
-                                          New SolidBrush(Color.Black), XL, YL, LeftFormat)
+                                          New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
 
-            YL = YL + Size.Height + PadValue
+            YCoord = YCoord + textSize.Height + PadValue
             If mCalcSubWoofers Then
 
-                Size = e.Graphics.MeasureString("SubWoofers Required: ", headerFont)
+                textSize = e.Graphics.MeasureString("SubWoofers Required: ", headerFont)
                 e.Graphics.DrawString("SubWoofer Qty: ", headerFont, _
-                                         New SolidBrush(Color.Black), Y + 50, YL, LeftFormat)
+                                         New SolidBrush(Color.Black), XCoord + 50, YCoord, LeftFormat)
                 ' Math.Round rounds midpoints to the even number. With 10 speakers and a ratio of
                 ' 4, 2.5 prints as 2. With 14 speakers and a ratio of 4, 3.5 prints as 4.
-                Dim RoundValue As Object = Item.TotalSpeakers / Item.SubWooferRatio
-                e.Graphics.DrawString(CStr(Math.Round(RoundValue)), printFont, _
-                                              New SolidBrush(Color.Black), XL, YL, LeftFormat)
+                e.Graphics.DrawString(CStr(Math.Round(Item.TotalSpeakers / Item.SubWooferRatio)), printFont, _
+                                              New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
 
-                YL = YL + Size.Height + PadValue
+                YCoord = YCoord + textSize.Height + PadValue
             End If
 
         Next

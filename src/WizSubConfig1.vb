@@ -171,16 +171,16 @@ Public Class WizSubConfig1
           ' Unlike BtnGenerate_Click, counts that round to 0 are left at 0 here.
           txtNumSubWoofersBass.Text = Math.Round(rawSubwoofRequirement_loud)
 
-          Dim myRTAForm As New FrmPrintPreviewSub
+          Dim myReportForm As New FrmPrintPreviewSub
           Try
-            myRTAForm.UseThisSpeaker = ThisSpkr
-            myRTAForm.SpeakerCount = txtSpkrCount.Text
-            myRTAForm.BuildReport()
+            myReportForm.UseThisSpeaker = ThisSpkr
+            myReportForm.SpeakerCount = txtSpkrCount.Text
+            myReportForm.BuildReport()
             ' The report becomes an MDI child before it is shown, since Mono runs Load again when
             ' a shown form is moved into the MDI parent. A failure in these steps is shown, and
             ' this dialog stays open.
-            myRTAForm.MdiParent = MainForm
-            myRTAForm.Show()
+            myReportForm.MdiParent = MainForm
+            myReportForm.Show()
             Me.Close()
           Catch ex As Exception
             MessageBox.Show("Error generating report: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
