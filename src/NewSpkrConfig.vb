@@ -51,7 +51,6 @@ Partial Public Class NewSpkrConfig
             FileStream = New IO.FileStream(SaveFileDialog1.FileName, IO.FileMode.Create)
             ASCIIConvert = New System.Text.ASCIIEncoding
 
-            Dim testbyte As String = "This is a line of text"
             ' ASCII writes one byte per character, so the buffer length equals the string length.
             ' Characters outside ASCII are written as '?'.
             ReDim ByteData(TextLine.Length - 1)
@@ -68,8 +67,6 @@ Partial Public Class NewSpkrConfig
         Dim ByteData() As Byte = Nothing
         Dim ASCIIConvert As New System.Text.ASCIIEncoding
         Dim FileStream As IO.FileStream = Nothing
-        Dim strForm As System.Windows.Forms.Form = Nothing
-        Dim f As Boolean = False
         OpenConfig = False
         OpenFileDialog1 = New OpenFileDialog
         OpenFileDialog1.Filter = "Ceiling Speaker Configurator Files (*.csc)|*.csc"
@@ -85,8 +82,6 @@ Partial Public Class NewSpkrConfig
 
             mString = ASCIIConvert.GetString(ByteData)
             vars = Split(mString, vbTab)
-
-            strForm = Nothing
 
             Try
                 ' With Option Strict Off, these strings are converted implicitly to Integer,
@@ -119,8 +114,6 @@ Partial Public Class NewSpkrConfig
         FileStream = Nothing
         ByteData = Nothing
         ASCIIConvert = Nothing
-        strForm = Nothing
-        f = Nothing
 
     End Function
 #End Region

@@ -81,16 +81,16 @@ Public Class NewSpkrConfigBackup
             ' so both ends depend on the same culture settings. A tab inside Config3text,
             ' Config4text or the name would shift every later field on load.
             output = CStr(mConfig2) & vbTab
-            output &= CStr(mConfig3.ToString) & vbTab
-            output &= CStr(mConfig3Text) & vbTab
-            output &= CStr(mConfig3_Low.ToString) & vbTab
-            output &= CStr(mConfig4.ToString) & vbTab
-            output &= CStr(mConfig4_Low.ToString) & vbTab
-            output &= CStr(mConfig4Text) & vbTab
-            output &= CStr(mConfig5Len.ToString) & vbTab
-            output &= CStr(mConfig5Width.ToString) & vbTab
-            output &= CStr(mConfig5Ceiling.ToString) & vbTab
-            output &= CStr(mConfigName.ToString) & vbTab '8
+            output &= mConfig3.ToString & vbTab
+            output &= mConfig3Text & vbTab
+            output &= mConfig3_Low.ToString & vbTab
+            output &= mConfig4.ToString & vbTab
+            output &= mConfig4_Low.ToString & vbTab
+            output &= mConfig4Text & vbTab
+            output &= mConfig5Len.ToString & vbTab
+            output &= mConfig5Width.ToString & vbTab
+            output &= mConfig5Ceiling.ToString & vbTab
+            output &= mConfigName.ToString & vbTab '8
 
             ' FileMode.Create replaces an existing file of the same name.
             filestream = New System.IO.FileStream(SaveFileDialog1.FileName, IO.FileMode.Create)
@@ -98,7 +98,6 @@ Public Class NewSpkrConfigBackup
             ' ASCIIEncoding writes one byte per character and turns any character above 127 into
             ' '?'. That one-to-one count is why the buffer is sized to the string length.
             enc = New System.Text.ASCIIEncoding
-            Dim txt As String = "This is a line of text"
             ReDim data(output.Length - 1)
 
             enc.GetBytes(output, 0, output.Length, data, 0)
@@ -118,7 +117,6 @@ Public Class NewSpkrConfigBackup
     ''' the two flags can load with different values.
     ''' </summary>
     Public Function OpenConfig() As Boolean
-        Dim den As Boolean = False
         OpenConfig = False
         Dim bytedata() As Byte
         Dim enc As New System.Text.ASCIIEncoding
@@ -148,17 +146,14 @@ Public Class NewSpkrConfigBackup
             ' the last, empty one is ignored.
             Parsed = Split(DataStr, vbTab)
 
-            Dim frm As System.Windows.Forms.Form = Nothing
-            Dim sName As String = ""
-
             Try
                 DataStr = CStr(mConfig2) & vbTab
                 DataStr &= mConfig3.ToString & vbTab
-                DataStr &= CStr(mConfig3Text) & vbTab
+                DataStr &= mConfig3Text & vbTab
                 DataStr &= mConfig3_Low.ToString & vbTab
                 DataStr &= mConfig4.ToString & vbTab
                 DataStr &= mConfig4_Low.ToString & vbTab
-                DataStr &= CStr(mConfig4Text) & vbTab
+                DataStr &= mConfig4Text & vbTab
                 DataStr &= mConfig5Len.ToString & vbTab
                 DataStr &= mConfig5Width.ToString & vbTab
                 DataStr &= mConfig5Ceiling.ToString & vbTab
@@ -189,8 +184,6 @@ Public Class NewSpkrConfigBackup
             filestream = Nothing
             bytedata = Nothing
             enc = Nothing
-            frm = Nothing
-            den = Nothing
             Return OpenConfig
         Else
             OpenConfig = False
@@ -215,9 +208,8 @@ Public Class NewSpkrConfigBackup
         If Not mResultsRefreshed Then
             mSpeakerResults = New ClsSpeakerModel("Results", "Results")
 
-            ' Reset is needed because GetEnumerator hands back the list itself, and its position
-            ' stays wherever the last loop left it. Without Reset, every call after the first
-            ' would see an empty catalogue.
+            ' For Each takes a fresh enumerator from GetEnumerator, so every call walks the whole
+            ' catalogue; Reset rewinds only the list's own position.
             mControl.Reset()
 
             For Each CurSpeaker In mControl
@@ -965,9 +957,9 @@ Public Class NewSpkrConfigBackup
                 ' Units is read on every get, so the value follows the current setting. 0.305
                 ' converts feet to metres, so 10 ft gives 3.05.
                 If Units = "metric" Then
-                    Return CDbl(mCeilingHeight * 0.305)
+                    Return mCeilingHeight * 0.305
                 Else
-                    Return CDbl(mCeilingHeight)
+                    Return mCeilingHeight
                 End If
 
             End Get
@@ -1013,7 +1005,7 @@ Public Class NewSpkrConfigBackup
                 Return mTotalVariance
             End Get
             Set(ByVal Value As Integer)
-                mTotalVariance = CInt(Value)
+                mTotalVariance = Value
             End Set
         End Property
 
@@ -1022,7 +1014,7 @@ Public Class NewSpkrConfigBackup
                 Return mTotalSpeakers
             End Get
             Set(ByVal Value As Integer)
-                mTotalSpeakers = CInt(Value)
+                mTotalSpeakers = Value
             End Set
         End Property
 
