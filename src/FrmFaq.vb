@@ -22,32 +22,32 @@ Public Class FrmFAQ
         ' A missing or malformed file throws out of Load, with no handler.
         XmlDoc.Load(StrFAQXMLFile)
 
-        Dim XmlItem, XmlItem1, XmlItem2 As XmlNode
-        Dim XmlList As Xml.XmlNodeList
-        Dim XmlList1 As Xml.XmlNodeList
+        Dim Information, InformationItem, Section As XmlNode
+        Dim InformationList As Xml.XmlNodeList
+        Dim SectionList As Xml.XmlNodeList
 
-        XmlList = XmlDoc.SelectNodes("faq/information")
+        InformationList = XmlDoc.SelectNodes("faq/information")
 
-        For Each XmlItem In XmlList
-            For Each XmlItem1 In XmlItem.ChildNodes
-                If XmlItem1.Name = "Title" Then
-                    lblTitle.Text = XmlItem1.InnerText
+        For Each Information In InformationList
+            For Each InformationItem In Information.ChildNodes
+                If InformationItem.Name = "Title" Then
+                    lblTitle.Text = InformationItem.InnerText
                 End If
-                If XmlItem1.Name = "LastUpdated" Then
-                    lblLastUpdate.Text = XmlItem1.InnerText
+                If InformationItem.Name = "LastUpdated" Then
+                    lblLastUpdate.Text = InformationItem.InnerText
                 End If
-                If XmlItem1.Name = "copyright" Then
-                    lblCopyright.Text = XmlItem1.InnerText
+                If InformationItem.Name = "copyright" Then
+                    lblCopyright.Text = InformationItem.InnerText
                 End If
             Next
         Next
 
-        XmlList1 = XmlDoc.SelectNodes("faq/section")
+        SectionList = XmlDoc.SelectNodes("faq/section")
 
-        For Each XmlItem2 In XmlList1
-            For Each XmlItem3 As XmlNode In XmlItem2.ChildNodes
-                If XmlItem3.Name = "title" Then
-                    LstFaq.Items.Add(XmlItem3.InnerText)
+        For Each Section In SectionList
+            For Each SectionItem As XmlNode In Section.ChildNodes
+                If SectionItem.Name = "title" Then
+                    LstFaq.Items.Add(SectionItem.InnerText)
                 End If
             Next
         Next
@@ -56,25 +56,25 @@ Public Class FrmFAQ
     End Sub
 
     Private Sub LstFaq_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LstFaq.SelectedIndexChanged
-        Dim XmlList2 As Xml.XmlNodeList
-        XmlList2 = XmlDoc.SelectNodes("faq/section")
-        Dim XmlItem4 As XmlNode
-        Dim bTrueFalse As Boolean
-        For Each XmlItem4 In XmlList2
-            bTrueFalse = False
-            For Each XmlItem5 As XmlNode In XmlItem4.ChildNodes
-                If XmlItem5.Name = "ID" Then
+        Dim SectionList As Xml.XmlNodeList
+        SectionList = XmlDoc.SelectNodes("faq/section")
+        Dim Section As XmlNode
+        Dim bSelected As Boolean
+        For Each Section In SectionList
+            bSelected = False
+            For Each SectionItem As XmlNode In Section.ChildNodes
+                If SectionItem.Name = "ID" Then
                     ' Section IDs must be the 0-based list positions written as plain integers
                     ' ("0", "1"), because list order and ID are matched only here. A deselect
                     ' gives -1, which matches nothing, so the text stays as it was.
-                    If XmlItem5.InnerText = CStr(LstFaq.SelectedIndex) Then
-                        bTrueFalse = True
+                    If SectionItem.InnerText = CStr(LstFaq.SelectedIndex) Then
+                        bSelected = True
                     End If
                 End If
                 ' The contents element must come after ID within its section, since the flag is
                 ' set only once ID has been seen. It is reset for each section.
-                If XmlItem5.Name = "contents" And bTrueFalse = True Then
-                    txtFaq.Text = XmlItem5.InnerText
+                If SectionItem.Name = "contents" And bSelected = True Then
+                    txtFaq.Text = SectionItem.InnerText
                 End If
             Next
         Next
@@ -105,7 +105,7 @@ Public Class FrmFAQ
                 System.Diagnostics.Process.Start(FAQPDFFilePath)
             End If
 
-        Catch TestError As Exception
+        Catch ex As Exception
             MsgBox("Error Returned opening FAQ PDF file, this file requires ADOBE Reader.", , "FAQ PDF")
             Exit Sub
         End Try

@@ -8,7 +8,7 @@ Imports Microsoft.Win32
 Public NotInheritable Class Globals
     Private Shared mUnits As String
     Private Shared mLH As String
-    Private Shared bWelcome As String
+    Private Shared mShowWelcome As String
 
     Private Shared mDataSource, mCatalog, mUID, mPWD, mPersistSecInfo, mRootDir As String
     Private Shared mAppName As String
@@ -23,13 +23,11 @@ Public NotInheritable Class Globals
 
     Public Shared Sub ShowWizardScreens(Optional ByVal ip_spkrconfigobj As NewSpkrConfig = Nothing, Optional ByVal Loadedfromfile As Boolean = False, Optional ByVal BtnNext As Boolean = False, Optional ByVal BtnPrev As Boolean = False, Optional ByVal FrmObject As Form = Nothing)
         Dim spkrconfigobj As New NewSpkrConfig
-        Dim _result As System.Windows.Forms.DialogResult = DialogResult.OK
+        Dim _Result As System.Windows.Forms.DialogResult = DialogResult.OK
         Dim CurrentForm As String = ""
         ' If neither button flag sends the flow elsewhere, this default reopens the first screen
         ' with the data collected so far.
         Dim StartConfig As String = "WizConfig2"
-        Dim LoadConfig As Integer = -25
-        Dim NextConfig As Integer = -25
 
         If ip_spkrconfigobj Is Nothing Then
             ' Do Nothing
@@ -53,7 +51,7 @@ Public NotInheritable Class Globals
             'Check if Form Object Passed not nothing. if so then Find name of the form and type cast it.
             Select Case FrmObject.Name
                 Case "WizConfig2"
-                    Dim cfg2 As New WizConfig2
+                    Dim cfg2 As WizConfig2
                     cfg2 = CType(FrmObject, WizConfig2)
                     CurrentForm = "WizConfig2"
                     spkrconfigobj.Config2 = cfg2.GetRdo()
@@ -245,13 +243,13 @@ Public NotInheritable Class Globals
         End Get
     End Property
 
-    Private Shared mMainWindowHandle As System.Windows.Forms.Form
+    Private Shared mMainForm As System.Windows.Forms.Form
     Public Shared Property MainForm() As Form
         Get
-            Return mMainWindowHandle
+            Return mMainForm
         End Get
         Set(ByVal Value As Form)
-            mMainWindowHandle = Value
+            mMainForm = Value
         End Set
     End Property
 
@@ -289,10 +287,10 @@ Public NotInheritable Class Globals
     ''' </summary>
     Public Shared Property ShowWelcome() As String
         Get
-            Return bWelcome
+            Return mShowWelcome
         End Get
         Set(ByVal Value As String)
-            bWelcome = Value
+            mShowWelcome = Value
         End Set
     End Property
     Public Shared Property LastHeight() As String
