@@ -58,76 +58,76 @@ Public Class FrmPrintPreview
     ''' are not printed. Coordinates are in the default page units of the printing Graphics.
     ''' </summary>
     Private Sub m_PrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles m_PrintDocument.PrintPage
-        Dim Font As New System.Drawing.Font("Arial", 12)
-        Dim italicfont As New System.Drawing.Font("Arial", 9, FontStyle.Italic)
-        Dim FontBold As New System.Drawing.Font("Arial", 12, FontStyle.Bold)
-        Dim DrawFormat As New System.Drawing.StringFormat
-        Dim drawFormat2 As New System.Drawing.StringFormat
-        Dim Vertical As New System.Drawing.StringFormat
-        Dim textHeight As SizeF
+        Dim printFont As New System.Drawing.Font("Arial", 12)
+        Dim subHeaderFont As New System.Drawing.Font("Arial", 9, FontStyle.Italic)
+        Dim headerFont As New System.Drawing.Font("Arial", 12, FontStyle.Bold)
+        Dim LeftFormat As New System.Drawing.StringFormat
+        Dim CenterFormat As New System.Drawing.StringFormat
+        Dim VerticalFormat As New System.Drawing.StringFormat
+        Dim textSize As SizeF
         Dim StringData As String
-        textHeight = Nothing
+        textSize = Nothing
         Dim XCoord As Integer = 90
         Dim XCoord2 As Integer = 450
         Dim YCoord As Integer = 50
-        Dim WidthBetween As Integer = 5
-        DrawFormat.LineAlignment = System.Drawing.StringAlignment.Near
-        DrawFormat.Alignment = System.Drawing.StringAlignment.Near
-        drawFormat2.LineAlignment = System.Drawing.StringAlignment.Center
-        drawFormat2.Alignment = System.Drawing.StringAlignment.Center
-        Vertical.FormatFlags = System.Drawing.StringFormatFlags.DirectionVertical
+        Dim PadValue As Integer = 5
+        LeftFormat.LineAlignment = System.Drawing.StringAlignment.Near
+        LeftFormat.Alignment = System.Drawing.StringAlignment.Near
+        CenterFormat.LineAlignment = System.Drawing.StringAlignment.Center
+        CenterFormat.Alignment = System.Drawing.StringAlignment.Center
+        VerticalFormat.FormatFlags = System.Drawing.StringFormatFlags.DirectionVertical
         ' The hidden PictureBox1 exists only to hold the logo image, which is drawn scaled to 50
         ' by 51.
         e.Graphics.DrawImage(PictureBox1.Image, 30, 15, 50, 51)
-        e.Graphics.DrawString("DRADETIA Professional Ceiling Speaker Configurator", FontBold, New SolidBrush(Color.Black), 250, 10, DrawFormat)
-        textHeight = e.Graphics.MeasureString("Project Name: ", FontBold)
-        e.Graphics.DrawString("Project Name: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
-        e.Graphics.DrawString(mConfigObj.ConfigName, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
+        e.Graphics.DrawString("DRADETIA Professional Ceiling Speaker Configurator", headerFont, New SolidBrush(Color.Black), 250, 10, LeftFormat)
+        textSize = e.Graphics.MeasureString("Project Name: ", headerFont)
+        e.Graphics.DrawString("Project Name: ", headerFont, New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
+        e.Graphics.DrawString(mConfigObj.ConfigName, printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
         ' YCoord is an Integer, so the measured height is rounded before it is added. Each row
         ' advances by the bold label's height plus the 5-unit gap, not by the value's height.
-        YCoord += textHeight.Height + WidthBetween
-        textHeight = e.Graphics.MeasureString("Print Date: ", FontBold)
-        e.Graphics.DrawString("Print Date: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
+        YCoord += textSize.Height + PadValue
+        textSize = e.Graphics.MeasureString("Print Date: ", headerFont)
+        e.Graphics.DrawString("Print Date: ", headerFont, New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
         ' The date is taken each time the page is rendered, so the preview and the printout each
         ' use their own render time.
-        e.Graphics.DrawString(FormatDateTime(Now, DateFormat.LongDate), Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-        YCoord += textHeight.Height + WidthBetween
+        e.Graphics.DrawString(FormatDateTime(Now, DateFormat.LongDate), printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+        YCoord += textSize.Height + PadValue
 
         'configuration
         Select Case mConfigObj.Config2
             Case 0
-                textHeight = e.Graphics.MeasureString("Configuration: ", FontBold)
-                e.Graphics.DrawString("Configuration: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
-                e.Graphics.DrawString("Music Only", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-                YCoord += textHeight.Height + WidthBetween
+                textSize = e.Graphics.MeasureString("Configuration: ", headerFont)
+                e.Graphics.DrawString("Configuration: ", headerFont, New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
+                e.Graphics.DrawString("Music Only", printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+                YCoord += textSize.Height + PadValue
 
-                textHeight = e.Graphics.MeasureString("Desired Sound Type: ", FontBold)
-                e.Graphics.DrawString("Desired Sound Type: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
-                e.Graphics.DrawString(mConfigObj.Config3text, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-                YCoord += textHeight.Height + WidthBetween
+                textSize = e.Graphics.MeasureString("Desired Sound Type: ", headerFont)
+                e.Graphics.DrawString("Desired Sound Type: ", headerFont, New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
+                e.Graphics.DrawString(mConfigObj.Config3text, printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+                YCoord += textSize.Height + PadValue
             Case 1
-                textHeight = e.Graphics.MeasureString("Configuration: ", FontBold)
-                e.Graphics.DrawString("Configuration: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
-                e.Graphics.DrawString("Paging Only", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-                YCoord += textHeight.Height + WidthBetween
+                textSize = e.Graphics.MeasureString("Configuration: ", headerFont)
+                e.Graphics.DrawString("Configuration: ", headerFont, New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
+                e.Graphics.DrawString("Paging Only", printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+                YCoord += textSize.Height + PadValue
 
-                textHeight = e.Graphics.MeasureString("Desired Sound Type: ", FontBold)
-                e.Graphics.DrawString("Desired Sound Type: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
-                e.Graphics.DrawString(mConfigObj.Config4text, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-                YCoord += textHeight.Height + WidthBetween
+                textSize = e.Graphics.MeasureString("Desired Sound Type: ", headerFont)
+                e.Graphics.DrawString("Desired Sound Type: ", headerFont, New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
+                e.Graphics.DrawString(mConfigObj.Config4text, printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+                YCoord += textSize.Height + PadValue
             Case 2
-                textHeight = e.Graphics.MeasureString("Configuration: ", FontBold)
-                e.Graphics.DrawString("Configuration: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
-                e.Graphics.DrawString("Music and Paging", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-                YCoord += textHeight.Height + WidthBetween
+                textSize = e.Graphics.MeasureString("Configuration: ", headerFont)
+                e.Graphics.DrawString("Configuration: ", headerFont, New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
+                e.Graphics.DrawString("Music and Paging", printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+                YCoord += textSize.Height + PadValue
 
-                textHeight = e.Graphics.MeasureString("Desired Sound Type: ", FontBold)
-                e.Graphics.DrawString("Desired Sound Type: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
+                textSize = e.Graphics.MeasureString("Desired Sound Type: ", headerFont)
+                e.Graphics.DrawString("Desired Sound Type: ", headerFont, New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
                 ' The four-line value block is measured, and its height replaces the label height
                 ' so the next row starts below the whole block.
-                textHeight = e.Graphics.MeasureString("---Music--" & vbLf & vbCr & mConfigObj.Config3text & vbLf & vbCr & "---Paging--" & vbLf & vbCr & mConfigObj.Config4text, Font)
-                e.Graphics.DrawString("---Music--" & vbLf & vbCr & mConfigObj.Config3text & vbLf & vbCr & "---Paging--" & vbLf & vbCr & mConfigObj.Config4text, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-                YCoord += textHeight.Height + WidthBetween
+                textSize = e.Graphics.MeasureString("---Music--" & vbLf & vbCr & mConfigObj.Config3text & vbLf & vbCr & "---Paging--" & vbLf & vbCr & mConfigObj.Config4text, printFont)
+                e.Graphics.DrawString("---Music--" & vbLf & vbCr & mConfigObj.Config3text & vbLf & vbCr & "---Paging--" & vbLf & vbCr & mConfigObj.Config4text, printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+                YCoord += textSize.Height + PadValue
         End Select
 
         ' The level shown is the larger of the two numeric values, and a non-numeric value counts
@@ -150,33 +150,33 @@ Public Class FrmPrintPreview
         If Spl3 = Spl4 Then
             Spl = Spl3
         End If
-        textHeight = e.Graphics.MeasureString("Recommended Minimum Sound Level (dB): ", FontBold)
-        e.Graphics.DrawString("Recommended Minimum Sound Level (dB): ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
-        e.Graphics.DrawString(Spl & "dB", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-        YCoord += textHeight.Height + WidthBetween
+        textSize = e.Graphics.MeasureString("Recommended Minimum Sound Level (dB): ", headerFont)
+        e.Graphics.DrawString("Recommended Minimum Sound Level (dB): ", headerFont, New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
+        e.Graphics.DrawString(Spl & "dB", printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+        YCoord += textSize.Height + PadValue
 
-        textHeight = e.Graphics.MeasureString("Room Dimensions: ", FontBold)
-        e.Graphics.DrawString("Room Dimensions: ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
-        YCoord += textHeight.Height + WidthBetween
-        textHeight = e.Graphics.MeasureString("Room Floor Area: ", FontBold)
-        e.Graphics.DrawString("Room Floor Area: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
-        e.Graphics.DrawString(mConfigObj.Config5Len & " (Square " & UnitName & ")", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-        YCoord += textHeight.Height + WidthBetween
-        textHeight = e.Graphics.MeasureString("Width: ", FontBold)
-        e.Graphics.DrawString("Height: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
-        e.Graphics.DrawString(mConfigObj.Config5Ceiling & " (" & UnitName & ")", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-        YCoord += textHeight.Height + WidthBetween
+        textSize = e.Graphics.MeasureString("Room Dimensions: ", headerFont)
+        e.Graphics.DrawString("Room Dimensions: ", headerFont, New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
+        YCoord += textSize.Height + PadValue
+        textSize = e.Graphics.MeasureString("Room Floor Area: ", headerFont)
+        e.Graphics.DrawString("Room Floor Area: ", headerFont, New SolidBrush(Color.Black), XCoord + 50, YCoord, LeftFormat)
+        e.Graphics.DrawString(mConfigObj.Config5Len & " (Square " & UnitName & ")", printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+        YCoord += textSize.Height + PadValue
+        textSize = e.Graphics.MeasureString("Width: ", headerFont)
+        e.Graphics.DrawString("Height: ", headerFont, New SolidBrush(Color.Black), XCoord + 50, YCoord, LeftFormat)
+        e.Graphics.DrawString(mConfigObj.Config5Ceiling & " (" & UnitName & ")", printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+        YCoord += textSize.Height + PadValue
 
         ' This adds a blank gap the height of the previous row before the note text.
-        YCoord += textHeight.Height + WidthBetween
+        YCoord += textSize.Height + PadValue
         StringData = "Once a speaker model has been identified, please use the DRADETIA DSD program"
-        textHeight = e.Graphics.MeasureString(StringData, italicfont)
-        e.Graphics.DrawString(StringData, italicfont, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
-        YCoord += textHeight.Height + WidthBetween
+        textSize = e.Graphics.MeasureString(StringData, subHeaderFont)
+        e.Graphics.DrawString(StringData, subHeaderFont, New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
+        YCoord += textSize.Height + PadValue
         StringData = "(available from the DRADETIAPro.com site) to more precisely compute quantity and placement"
-        textHeight = e.Graphics.MeasureString(StringData, italicfont)
-        e.Graphics.DrawString(StringData, italicfont, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
-        YCoord += textHeight.Height + WidthBetween
+        textSize = e.Graphics.MeasureString(StringData, subHeaderFont)
+        e.Graphics.DrawString(StringData, subHeaderFont, New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
+        YCoord += textSize.Height + PadValue
 
         mConfigObj.SelectedSpeakers.Reset()
         Dim SpeakerCount As Integer = 0
@@ -187,19 +187,19 @@ Public Class FrmPrintPreview
         For Each SelectedSpeaker In mConfigObj.SelectedSpeakers
             SpeakerCount += 1
             e.Graphics.DrawLine(New Pen(Color.Black), XCoord, YCoord, XCoord + 600, YCoord)
-            YCoord += WidthBetween
-            textHeight = e.Graphics.MeasureString("Selected Speaker #" & SpeakerCount.ToString & ": ", FontBold)
-            e.Graphics.DrawString("Selected Speaker #" & SpeakerCount.ToString & ": ", FontBold, New SolidBrush(Color.Black), XCoord, YCoord, DrawFormat)
-            e.Graphics.DrawString(SelectedSpeaker.Model, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-            YCoord += textHeight.Height + WidthBetween
-            textHeight = e.Graphics.MeasureString("Tap Settings: ", FontBold)
-            e.Graphics.DrawString("Tap Settings: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
-            e.Graphics.DrawString(SelectedSpeaker.Tap, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-            YCoord += textHeight.Height + WidthBetween
-            textHeight = e.Graphics.MeasureString("Qty Required: ", FontBold)
-            e.Graphics.DrawString("Qty Required: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
-            e.Graphics.DrawString(SelectedSpeaker.TotalSpeakers, Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-            YCoord += textHeight.Height + WidthBetween
+            YCoord += PadValue
+            textSize = e.Graphics.MeasureString("Selected Speaker #" & SpeakerCount.ToString & ": ", headerFont)
+            e.Graphics.DrawString("Selected Speaker #" & SpeakerCount.ToString & ": ", headerFont, New SolidBrush(Color.Black), XCoord, YCoord, LeftFormat)
+            e.Graphics.DrawString(SelectedSpeaker.Model, printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+            YCoord += textSize.Height + PadValue
+            textSize = e.Graphics.MeasureString("Tap Settings: ", headerFont)
+            e.Graphics.DrawString("Tap Settings: ", headerFont, New SolidBrush(Color.Black), XCoord + 50, YCoord, LeftFormat)
+            e.Graphics.DrawString(SelectedSpeaker.Tap, printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+            YCoord += textSize.Height + PadValue
+            textSize = e.Graphics.MeasureString("Qty Required: ", headerFont)
+            e.Graphics.DrawString("Qty Required: ", headerFont, New SolidBrush(Color.Black), XCoord + 50, YCoord, LeftFormat)
+            e.Graphics.DrawString(SelectedSpeaker.TotalSpeakers, printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+            YCoord += textSize.Height + PadValue
 
 
             'Spacing Distance
@@ -210,29 +210,29 @@ Public Class FrmPrintPreview
             Else
                 SpacingText = Math.Round(Math.Sqrt(SelectedSpeaker.SqFt), 2)
             End If
-            textHeight = e.Graphics.MeasureString("Spacing Distance: ", FontBold)
-            e.Graphics.DrawString("Spacing Distance: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
-            e.Graphics.DrawString(SpacingText & " (" & UnitName & ")", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-            YCoord += textHeight.Height + WidthBetween
-            textHeight = e.Graphics.MeasureString("Continuous SPL Capability (dB): ", FontBold)
-            e.Graphics.DrawString("Continuous SPL Capability (dB): ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
-            e.Graphics.DrawString(SelectedSpeaker.dB & "dB", Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-            YCoord += textHeight.Height + WidthBetween
+            textSize = e.Graphics.MeasureString("Spacing Distance: ", headerFont)
+            e.Graphics.DrawString("Spacing Distance: ", headerFont, New SolidBrush(Color.Black), XCoord + 50, YCoord, LeftFormat)
+            e.Graphics.DrawString(SpacingText & " (" & UnitName & ")", printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+            YCoord += textSize.Height + PadValue
+            textSize = e.Graphics.MeasureString("Continuous SPL Capability (dB): ", headerFont)
+            e.Graphics.DrawString("Continuous SPL Capability (dB): ", headerFont, New SolidBrush(Color.Black), XCoord + 50, YCoord, LeftFormat)
+            e.Graphics.DrawString(SelectedSpeaker.dB & "dB", printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+            YCoord += textSize.Height + PadValue
             If mCalcSubWoofers = True Then
-                textHeight = e.Graphics.MeasureString("Extended Bass SubWoofers: ", FontBold)
-                e.Graphics.DrawString("Extended Bass SubWoofers: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
+                textSize = e.Graphics.MeasureString("Extended Bass SubWoofers: ", headerFont)
+                e.Graphics.DrawString("Extended Bass SubWoofers: ", headerFont, New SolidBrush(Color.Black), XCoord + 50, YCoord, LeftFormat)
                 ' Math.Round rounds halves to even, so 20 speakers with multiplier 1 and ratio 8
                 ' give 2.5, which prints as 2. 12 speakers give 1.5, which prints as 2.
                 CalcSub = (SelectedSpeaker.TotalSpeakers * SelectedSpeaker.SubWooferRationMultiplier) / SelectedSpeaker.SubWooferRatio
-                e.Graphics.DrawString(Math.Round(CalcSub), Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-                YCoord += textHeight.Height + WidthBetween
+                e.Graphics.DrawString(Math.Round(CalcSub), printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+                YCoord += textSize.Height + PadValue
             End If
             If mCalcSubWoofersSuper = True Then
-                textHeight = e.Graphics.MeasureString("Superior Bass SubWoofers: ", FontBold)
-                e.Graphics.DrawString("Superior Bass SubWoofers: ", FontBold, New SolidBrush(Color.Black), XCoord + 50, YCoord, DrawFormat)
+                textSize = e.Graphics.MeasureString("Superior Bass SubWoofers: ", headerFont)
+                e.Graphics.DrawString("Superior Bass SubWoofers: ", headerFont, New SolidBrush(Color.Black), XCoord + 50, YCoord, LeftFormat)
                 CalcSubSuper = (SelectedSpeaker.TotalSpeakers * SelectedSpeaker.SubWooferRationMultiplierLoud) / SelectedSpeaker.SubWooferRatioLoud
-                e.Graphics.DrawString(Math.Round(CalcSubSuper), Font, New SolidBrush(Color.Black), XCoord2, YCoord, DrawFormat)
-                YCoord += textHeight.Height + WidthBetween
+                e.Graphics.DrawString(Math.Round(CalcSubSuper), printFont, New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
+                YCoord += textSize.Height + PadValue
             End If
 
         Next
