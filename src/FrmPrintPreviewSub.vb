@@ -18,7 +18,6 @@ Public Class FrmPrintPreviewSub
 
     End Sub
 
-    ' Start Add for print
     Private m_PrintBitmap As System.Drawing.Bitmap
 
     Public WriteOnly Property UseThisSpeaker() As Object
@@ -48,8 +47,6 @@ Public Class FrmPrintPreviewSub
         PrintPreviewControl1.Document = m_PrintDocument
     End Sub
 
-    ' End Add for print
-
 #End Region
 
 #Region " Declarations "
@@ -58,9 +55,9 @@ Public Class FrmPrintPreviewSub
                         ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, _
                         ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, _
                         ByVal dwRop As Integer) As Boolean
-    Public WriteOnly Property PrintBitmap() As System.Drawing.Bitmap   ' Add for print
-        Set(ByVal Value As System.Drawing.Bitmap)   ' Add for print
-            m_PrintBitmap = Value   ' Add for print
+    Public WriteOnly Property PrintBitmap() As System.Drawing.Bitmap
+        Set(ByVal Value As System.Drawing.Bitmap)
+            m_PrintBitmap = Value
             ' Assigning a new PrintDocument to the WithEvents field moves the PrintPage handler to
             ' it; the dialog and the preview both point at this same instance.
             m_PrintDocument = New System.Drawing.Printing.PrintDocument
@@ -244,7 +241,6 @@ Public Class FrmPrintPreviewSub
     End Sub
 
     Private Sub MnuFilePrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuFilePrint.Click
-        ' Add PrintAll and fix missing printer with message box.
         Try
             Dim mPrintDialog As New PrintDialog
             mPrintDialog.PrinterSettings = PrintSettings

@@ -108,8 +108,8 @@ Public Class FrmPrintSPL
         e.Graphics.DrawString(Me.mConfigObj.ConfigName, printFont, _
                                       New SolidBrush(Color.Black), XCoord2, YCoord, LeftFormat)
 
-        ' YCoord is an Integer, so adding the Single height rounds the result. For example, 50 + 18.6
-        ' + 5 = 73.6 is stored as 74.
+        ' YCoord is an Integer, so adding the Single height rounds the result. For example,
+        ' 50 + 18.6 + 5 = 73.6 is stored as 74.
         YCoord = YCoord + textSize.Height + PadValue
         textSize = e.Graphics.MeasureString("Print Date: ", headerFont)
         e.Graphics.DrawString("Print Date: ", headerFont, _

@@ -44,9 +44,9 @@ Public Class WizConfig4
     ''' Returns the chosen option's text, or Nothing when no option is checked.
     ''' </summary>
     Public Function getRdoText() As String
-        For Each Option1 As RadioButton In Levels()
-            If Option1.Checked Then
-                Return Option1.Text
+        For Each Level As RadioButton In Levels()
+            If Level.Checked Then
+                Return Level.Text
             End If
         Next
         Return Nothing
